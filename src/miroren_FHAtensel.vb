@@ -166,7 +166,7 @@ Public Class miroren_FHAtensel
             ' applied row by row below.
             miroren_Var.SQL = "Select * From [Cert] "
             ' Rows come back sorted by Unit_No first, so the list is grouped by unit.
-            miroren_Var.SQL = miroren_Var.SQL & "Order by Unit_No ASC, Eff_Dt ASC, C_Ent DESC "
+            miroren_Var.SQL = miroren_Var.SQL & "Order by Unit_No ASC, Eff_Date ASC, C_Ent DESC "
 
             Dim Command4 As OleDbCommand = New OleDbCommand(miroren_Var.SQL, CSQL2)
 

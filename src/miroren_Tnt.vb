@@ -38,7 +38,7 @@ Module miroren_Tnt
         '-------------------------
         'Get Tenant ID
         '-------------------------
-        SQL = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & App_Path & "\MIRORENTntInfo.MDB;Jet OLEDB:Database Password=YOUR_DB_PASSWORD;"
+        SQL = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & App_Path & "\RRHATXTNTINFO.MDB;Jet OLEDB:Database Password=YOUR_DB_PASSWORD;"
         Dim A_Cn As New OleDb.OleDbConnection(SQL)
         ' Sorting by Tnt_ID descending puts the largest key in the first row, so a single Read is
         ' enough; with keys 3, 7 and 41 the next key is 42.
@@ -58,7 +58,7 @@ Module miroren_Tnt
         'Add Tenant
         '----------------------------------------
         Try
-            SQL = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & App_Path & "\MIRORENTntInfo.MDB;Jet OLEDB:Database Password=YOUR_DB_PASSWORD;"
+            SQL = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & App_Path & "\RRHATXTNTINFO.MDB;Jet OLEDB:Database Password=YOUR_DB_PASSWORD;"
             Using A_Cn As New OleDb.OleDbConnection(SQL)
                 Dim A_Da As New OleDb.OleDbDataAdapter
                 SQL = "Select * From Tnt_Info"
@@ -128,7 +128,7 @@ Module miroren_Tnt
     Private Sub Save_Edit_Tnt()
         'edits  tenant data
         Try
-            Dim Str_SQL As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & App_Path & "\MIRORENTntInfo.MDB;Jet OLEDB:Database Password=YOUR_DB_PASSWORD;"
+            Dim Str_SQL As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & App_Path & "\RRHATXTNTINFO.MDB;Jet OLEDB:Database Password=YOUR_DB_PASSWORD;"
             Using A_Cn As New OleDb.OleDbConnection(Str_SQL)
                 Dim A_Da As New OleDb.OleDbDataAdapter
                 Str_SQL = "Select * From Tnt_Info"
@@ -202,7 +202,7 @@ Module miroren_Tnt
         Try
             ' The list on the miroren_tensel form is cleared before the record is read.
             miroren_tensel.List1.Items.Clear()
-            Dim Str_SQL As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & App_Path & "\MIRORENTntInfo.MDB;Jet OLEDB:Database Password=YOUR_DB_PASSWORD;"
+            Dim Str_SQL As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & App_Path & "\RRHATXTNTINFO.MDB;Jet OLEDB:Database Password=YOUR_DB_PASSWORD;"
             Dim A_Cn As New OleDb.OleDbConnection(Str_SQL)
             Str_SQL = "Select * From [Tnt_Info] "
             ' OLE DB binds the ? markers by position, so the parameters must be added in this

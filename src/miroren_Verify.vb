@@ -426,8 +426,8 @@ Module miroren_Verify
     ''' <summary>
     ''' Converts the first tenant layout, table Tnt in TNTINFO.MDB, into RRHATXTNTINFO.MDB. It reads
     ''' all rows into the module arrays, copies the template, then inserts one Tnt_Info row per
-    ''' buffered tenant. The old layout has eight household members, so the Tnt9 and Tnt10 columns
-    ''' are not set here.
+    ''' buffered tenant. The old layout has eight household members, so Tnt9 and Tnt10 start empty
+    ''' with their values at 0.
     ''' </summary>
     Private Sub Conv_Tnt_Info_0_1()
         Try
@@ -530,6 +530,10 @@ Module miroren_Verify
                     Tnt_Dr("Tnt7A") = A18(I)
                     Tnt_Dr("Tnt8") = A19(I)
                     Tnt_Dr("Tnt8A") = A20(I)
+                    Tnt_Dr("Tnt9") = ""
+                    Tnt_Dr("Tnt9A") = 0
+                    Tnt_Dr("Tnt10") = ""
+                    Tnt_Dr("Tnt10A") = 0
                     Tnt_Dr("Lease_Eff") = A21(I)
                     Tnt_Dr("Lease_End") = A22(I)
                     Tnt_Dr("GMC") = A23(I)
@@ -831,7 +835,7 @@ Module miroren_Verify
 
         Try
 
-            Sql = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & App_Path & "\" & "MIRORENTntInfo.MDB;Jet OLEDB:Database Password=YOUR_DB_PASSWORD;"
+            Sql = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & App_Path & "\" & "RRHATXTNTINFO.MDB;Jet OLEDB:Database Password=YOUR_DB_PASSWORD;"
             Dim Tnt_Con As New OleDbConnection(Sql)
             Sql = "Select * From [Tnt_Info] "
             ' The ordering makes tenants go into the new file in ascending ID order.
