@@ -15,7 +15,7 @@ Public Class Support
     Public ReadOnly Messages As New List(Of String)
     ''' <summary>The button that answers the next message boxes.</summary>
     Public Reply As String = "OK"
-    Private ReadOnly Pending As New List(Of KeyValuePair(Of Type, Action(Of Form)))
+    Private ReadOnly Pending As New List(Of KeyValuePair(Of Func(Of Form, Boolean), Action(Of Form)))
     Private WithEvents Driver As New Timer With {.Interval = 30, .Enabled = True}
     Private Stuck_Since As Date = Date.MaxValue
 
@@ -56,16 +56,37 @@ Public Class Support
 
     ''' <summary>Runs Handler on the next modal dialog of type T, once.</summary>
     Public Sub On_Dialog(Of T As Form)(ByVal Handler As Action(Of T))
-        Pending.Add(New KeyValuePair(Of Type, Action(Of Form))(GetType(T), Sub(F) Handler(CType(F, T))))
+        Pending.Add(New KeyValuePair(Of Func(Of Form, Boolean), Action(Of Form))(Function(F) TypeOf F Is T, Sub(F) Handler(CType(F, T))))
     End Sub
+
+    ''' <summary>Clicks OK on the next dialog of the given form type name (a common dialog's form).</summary>
+    Public Sub OK_On(ByVal Type_Name As String)
+        Pending.Add(New KeyValuePair(Of Func(Of Form, Boolean), Action(Of Form))(Function(F) F.GetType().Name = Type_Name, Sub(F) Find_Button(F, "OK").PerformClick()))
+    End Sub
+
+    Private Shared Function Find_Button(ByVal Parent As Control, ByVal Text As String) As Button
+        For Each C As Control In Parent.Controls
+            If TypeOf C Is Button AndAlso C.Text.Replace("&", "") = Text Then Return CType(C, Button)
+            Dim Inner As Button = Find_Button(C, Text)
+            If Inner IsNot Nothing Then Return Inner
+        Next
+        Return Nothing
+    End Function
 
     ''' <summary>Raises Validating on every box, as leaving each of them does.</summary>
     Public Shared Sub Validate(ByVal F As Form)
         F.ValidateChildren()
     End Sub
 
-    ''' <summary>Rows of a table, read straight from a database file of the App_Path.</summary>
+    ''' <summary>
+    ''' Rows of a table, read straight from a database file of the App_Path; the Jet stand-in (late
+    ''' bound: its types share their names with System.Data's) first turns a template copy that
+    ''' still holds SQL text into a database.
+    ''' </summary>
     Public Function Rows(ByVal File_Name As String, ByVal Sql As String) As DataRowCollection
+        Dim Jet As Object = Activator.CreateInstance(GetType(miroren_Verify).Assembly.GetType("System.Data.OleDb.OleDbConnection"), "Data Source=" & Path.Combine(Dir, File_Name))
+        Jet.Open()
+        Jet.Close()
         Dim T As New DataTable
         Using Con As New SqliteConnection("Data Source=" & Path.Combine(Dir, File_Name))
             Con.Open()
@@ -73,6 +94,11 @@ Public Class Support
         End Using
         Return T.Rows
     End Function
+
+    ''' <summary>Raises Validating on one box, as leaving it does.</summary>
+    Public Shared Sub Leave(ByVal Box As Control)
+        GetType(Control).GetMethod("OnValidating", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Box, New Object() {New ComponentModel.CancelEventArgs()})
+    End Sub
 
     Private Sub Driver_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Driver.Tick
         For Each F As Form In Application.OpenForms.Cast(Of Form)().Where(Function(O) O.Visible).ToArray()
@@ -84,7 +110,7 @@ Public Class Support
                 Exit Sub
             End If
             If Not F.Modal Then Continue For
-            Dim Match = Pending.FirstOrDefault(Function(P) P.Key Is F.GetType())
+            Dim Match = Pending.FirstOrDefault(Function(P) P.Key(F))
             If Match.Value IsNot Nothing Then
                 Pending.Remove(Match)
                 Stuck_Since = Date.MaxValue
