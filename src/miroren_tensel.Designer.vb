@@ -38,7 +38,7 @@ Partial Class miroren_tensel
         'Label1
         '
         Me.Label1.Location = New System.Drawing.Point(8, 11)
-        Me.Label1.Size = New System.Drawing.Size(100, 16)
+        Me.Label1.Size = New System.Drawing.Size(80, 16)
         Me.Label1.TabIndex = 3
         Me.Label1.Text = "Unit No."
         Me.Label1.Name = "Label1"
@@ -46,14 +46,14 @@ Partial Class miroren_tensel
         'Label2
         '
         Me.Label2.Location = New System.Drawing.Point(92, 11)
-        Me.Label2.Size = New System.Drawing.Size(200, 16)
+        Me.Label2.Size = New System.Drawing.Size(180, 16)
         Me.Label2.TabIndex = 4
         Me.Label2.Text = "Head Tenant"
         Me.Label2.Name = "Label2"
         '
         'Label3
         '
-        Me.Label3.Location = New System.Drawing.Point(310, 11)
+        Me.Label3.Location = New System.Drawing.Point(290, 11)
         Me.Label3.Size = New System.Drawing.Size(200, 16)
         Me.Label3.TabIndex = 5
         Me.Label3.Text = "Lease Dates"
