@@ -38,7 +38,6 @@ Namespace Global.CrystalDecisions.CrystalReports.Engine
 
         Public Sub ApplyLogOnInfo(ByVal logOnInfo As Global.CrystalDecisions.Shared.TableLogOnInfo)
             Me.LogOnInfo = logOnInfo
-            Data = New DataTable(Name)
             Using Con As New OleDbConnection("Data Source=" & logOnInfo.ConnectionInfo.DatabaseName)
                 Dim Da As New OleDbDataAdapter()
                 Da.SelectCommand = New OleDbCommand("Select * From [" & Name & "]", Con)
@@ -69,8 +68,8 @@ Namespace Global.CrystalDecisions.CrystalReports.Engine
         Private File_Name As String = ""
 
         Public Sub Load(ByVal filename As String)
-            Dim Lines() As String = IO.File.ReadAllLines(filename.Replace("\", "/"))
             File_Name = filename.Replace("\", "/")
+            Dim Lines() As String = IO.File.ReadAllLines(File_Name)
             Database = New Database
             For Each Line As String In Lines
                 If Line.StartsWith("Title=") Then Title = Line.Substring(6).Trim()
