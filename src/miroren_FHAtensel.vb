@@ -275,11 +275,12 @@ Public Class miroren_FHAtensel
     End Sub
 
     ''' <summary>
-    ''' Repeats the Cmd_OK_Click steps apart from the selection check and the Tnt_ID reset. Clr_Tnt,
-    ''' run inside Load_Tnt_Cert, sets Tnt_ID to 0 anyway, so both paths leave the same shared
-    ''' values.
+    ''' Repeats the Cmd_OK_Click steps apart from the Tnt_ID reset, and like it does nothing while no
+    ''' row is selected. Clr_Tnt, run inside Load_Tnt_Cert, sets Tnt_ID to 0 anyway, so both paths
+    ''' leave the same shared values.
     ''' </summary>
     Private Sub List1_DoubleClick(ByVal sender As Object, ByVal e As EventArgs) Handles List1.DoubleClick
+        If List1.SelectedIndex < 0 Then Exit Sub
         Me.Cursor = Cursors.WaitCursor
         miroren_Var.Unit_No = Trim(Mid(List1.Text, 1, 12))
         miroren_Var.Eff_Dt = Trim(Mid(List1.Text, 66, 15))

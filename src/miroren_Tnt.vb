@@ -120,9 +120,10 @@ Module miroren_Tnt
                 A_Cn.Close()
             End Using
         Catch ex As Exception
-            ' Any failure is shown with the method name in front, and Save_Tnt_Info is not told
-            ' that the save failed.
+            ' Any failure is shown with the method name in front. Cncl = 1 tells the caller that
+            ' nothing was saved, and Tnt_ID goes back to 0 so that the next save inserts again.
             MsgBox("Save_Add_Tnt " & ex.Message)
+            Tnt_ID = 0 : Cncl = 1
         End Try
     End Sub
     Private Sub Save_Edit_Tnt()
@@ -192,6 +193,7 @@ Module miroren_Tnt
             End Using
         Catch ex As Exception
             MsgBox(ex.Message)
+            Cncl = 1
         End Try
     End Sub
     Public Sub Load_Tnt()
@@ -214,8 +216,8 @@ Module miroren_Tnt
             A_Cm.Parameters.AddWithValue("@Tnt_ID", Tnt_ID)
             A_Cn.Open()
             Dim A_Dr As OleDb.OleDbDataReader = A_Cm.ExecuteReader(CommandBehavior.CloseConnection)
-            ' When no row matches both keys, nothing is read and the shared variables keep their
-            ' previous values, which are then copied and shown.
+            ' When no row matches both keys, the shared variables are cleared as for a new
+            ' tenant, so no earlier tenant's values are copied and shown under this key.
             If A_Dr.Read Then
                 Unit_No = A_Dr("Unit_No")
                 Unit_Add = A_Dr("Unit_Add").ToString
@@ -254,6 +256,8 @@ Module miroren_Tnt
                 Con_Per = A_Dr("Con_Per").ToString
                 Con_Add = A_Dr("Con_Add").ToString
                 Con_Fon = A_Dr("Con_Fon").ToString
+            Else
+                Clr_Tnt_Var()
             End If
             A_Cn.Close()
             'populate the vars so the can be used in the edit form
@@ -298,10 +302,11 @@ Module miroren_Tnt
             T_Con_Fon = Con_Fon
         Catch ex As Exception
             MsgBox(ex.Message)
+            Clr_Tnt_Var()
         End Try
 
-        ' This call sits after the Try, so the form is filled even when the read failed, using
-        ' whatever values the variables then hold.
+        ' This call sits after the Try, so the form is filled even when the read failed, then
+        ' with the cleared values.
         Fill_Tnt_Info()
     End Sub
     Public Sub Fill_Tnt_Info()

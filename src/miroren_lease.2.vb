@@ -18,9 +18,9 @@ Partial Public Class miroren_lease
 			Txt24.Text = "0"
 		End If
 		If IsNumeric(Txt24.Text) = True Then
-            Utl = Val(Txt24.Text)
+            Utl = Val(Replace(Txt24.Text, ",", ""))
 			Txt24.MaxLength = 11
-			Txt24.Text = Format(Val(Txt24.Text), "###,###,##0")
+			Txt24.Text = Format(Val(Replace(Txt24.Text, ",", "")), "###,###,##0")
 			Txt24.ForeColor = System.Drawing.Color.Black
 		Else
 			MsgBox("Entry must be numeric! ", MsgBoxStyle.Exclamation, " Entry Validation ...")
@@ -263,7 +263,7 @@ Partial Public Class miroren_lease
                     If MsgBox("Save displayed tenant entry before exiting? ", MsgBoxStyle.Question + MsgBoxStyle.YesNo, " Exiting Program ...") = MsgBoxResult.Yes Then
                         ' Varify_Info reporting Cncl = 1 keeps the program open. It resets Cncl
                         ' and the cursor so the next exit attempt starts clean. Otherwise the
-                        ' entry is saved before End.
+                        ' entry is saved before End, unless the save reports Cncl = 1 (failed).
                         Varify_Info()
                         If Cncl = 1 Then
                             Cncl = 0
@@ -271,6 +271,7 @@ Partial Public Class miroren_lease
                             Exit Sub
                         Else
                             Save_Tnt_Info()
+                            If Cncl = 1 Then Cncl = 0 : Exit Sub
                             End
                         End If
                     Else

@@ -507,13 +507,13 @@ EventExitSub:
     Private Sub Txt17_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Txt17.TextChanged
     End Sub
     ''' <summary>
-    ''' Rewrites the text into its editing form. Val reads the leading number, and the "########0"
-    ''' pattern prints it with no grouping or decimals, so 12.6 becomes "13" and an empty box
-    ''' becomes "0". MaxLength 9 limits typing to nine characters. The colour comes from QBColor(9),
-    ''' where the later money boxes use Color.Blue.
+    ''' Rewrites the text into its editing form. Val reads the number once the grouping commas are
+    ''' dropped, and the "########0" pattern prints it with no grouping or decimals, so "1,500"
+    ''' becomes "1500", 12.6 becomes "13" and an empty box becomes "0". MaxLength 9 limits typing to
+    ''' nine characters. The colour comes from QBColor(9), where the later money boxes use Color.Blue.
     ''' </summary>
     Private Sub Txt17_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Txt17.Enter
-        Txt17.Text = VB.Format(VB.Val(Txt17.Text), "########0")
+        Txt17.Text = VB.Format(VB.Val(VB.Replace(Txt17.Text, ",", "")), "########0")
         Txt17.MaxLength = 9
         Txt17.ForeColor = System.Drawing.ColorTranslator.FromOle(VB.QBColor(9))
         Txt17.SelectionStart = 0
@@ -559,10 +559,10 @@ EventExitSub:
             Txt17.Text = "0"
         End If
         If IsNumeric(Txt17.Text) Then
-            GMC = VB.Val(Txt17.Text)
+            GMC = VB.Val(VB.Replace(Txt17.Text, ",", ""))
 
             Txt17.MaxLength = 11
-            Txt17.Text = VB.Format(VB.Val(Txt17.Text), "###,###,##0")
+            Txt17.Text = VB.Format(VB.Val(VB.Replace(Txt17.Text, ",", "")), "###,###,##0")
             Txt17.ForeColor = System.Drawing.Color.Black
             GoTo EventExitSub
         Else
@@ -583,7 +583,7 @@ EventExitSub:
     ''' stored zero still shows as "0" rather than an empty box.
     ''' </summary>
     Private Sub Txt18_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Txt18.Enter
-        Txt18.Text = VB.Format(VB.Val(Txt18.Text), "########0")
+        Txt18.Text = VB.Format(VB.Val(VB.Replace(Txt18.Text, ",", "")), "########0")
         Txt18.MaxLength = 9
         Txt18.ForeColor = System.Drawing.Color.Blue
         Txt18.SelectionStart = 0
@@ -627,10 +627,10 @@ EventExitSub:
             Txt18.Text = "0"
         End If
         If IsNumeric(Txt18.Text) Then
-            Tnt_Rnt = VB.Val(Txt18.Text)
+            Tnt_Rnt = VB.Val(VB.Replace(Txt18.Text, ",", ""))
 
             Txt18.MaxLength = 11
-            Txt18.Text = VB.Format(VB.Val(Txt18.Text), "###,###,##0")
+            Txt18.Text = VB.Format(VB.Val(VB.Replace(Txt18.Text, ",", "")), "###,###,##0")
             Txt18.ForeColor = System.Drawing.Color.Black
             GoTo EventExitSub
         Else
@@ -652,7 +652,7 @@ EventExitSub:
     ''' because the pattern prints no decimals.
     ''' </summary>
     Private Sub Txt19_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Txt19.Enter
-        Txt19.Text = VB.Format(VB.Val(Txt19.Text), "########0")
+        Txt19.Text = VB.Format(VB.Val(VB.Replace(Txt19.Text, ",", "")), "########0")
         Txt19.MaxLength = 9
         Txt19.ForeColor = System.Drawing.Color.Blue
         Txt19.SelectionStart = 0
@@ -696,10 +696,10 @@ EventExitSub:
             Txt19.Text = "0"
         End If
         If IsNumeric(Txt19.Text) Then
-            Utl_Ref = VB.Val(Txt19.Text)
+            Utl_Ref = VB.Val(VB.Replace(Txt19.Text, ",", ""))
 
             Txt19.MaxLength = 11
-            Txt19.Text = VB.Format(VB.Val(Txt19.Text), "###,###,##0")
+            Txt19.Text = VB.Format(VB.Val(VB.Replace(Txt19.Text, ",", "")), "###,###,##0")
             Txt19.ForeColor = System.Drawing.Color.Black
             GoTo EventExitSub
         Else
@@ -720,7 +720,7 @@ EventExitSub:
     ''' Same editing form and nine-character typing limit as the other money boxes.
     ''' </summary>
     Private Sub Txt20_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Txt20.Enter
-        Txt20.Text = VB.Format(VB.Val(Txt20.Text), "########0")
+        Txt20.Text = VB.Format(VB.Val(VB.Replace(Txt20.Text, ",", "")), "########0")
         Txt20.MaxLength = 9
         Txt20.ForeColor = System.Drawing.Color.Blue
         Txt20.SelectionStart = 0
@@ -763,10 +763,10 @@ EventExitSub:
             Txt20.Text = "0"
         End If
         If IsNumeric(Txt20.Text) Then
-            Sec_Dep = VB.Val(Txt20.Text)
+            Sec_Dep = VB.Val(VB.Replace(Txt20.Text, ",", ""))
 
             Txt20.MaxLength = 11
-            Txt20.Text = VB.Format(VB.Val(Txt20.Text), "###,###,##0")
+            Txt20.Text = VB.Format(VB.Val(VB.Replace(Txt20.Text, ",", "")), "###,###,##0")
             Txt20.ForeColor = System.Drawing.Color.Black
             GoTo EventExitSub
         Else
@@ -787,7 +787,7 @@ EventExitSub:
     ''' Rewrites Txt21 to bare digits and selects them for overwriting.
     ''' </summary>
     Private Sub Txt21_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Txt21.Enter
-        Txt21.Text = VB.Format(VB.Val(Txt21.Text), "########0")
+        Txt21.Text = VB.Format(VB.Val(VB.Replace(Txt21.Text, ",", "")), "########0")
         Txt21.MaxLength = 9
         Txt21.ForeColor = System.Drawing.Color.Blue
         Txt21.SelectionStart = 0
@@ -831,10 +831,10 @@ EventExitSub:
             Txt21.Text = "0"
         End If
         If IsNumeric(Txt21.Text) Then
-            Bas = VB.Val(Txt21.Text)
+            Bas = VB.Val(VB.Replace(Txt21.Text, ",", ""))
 
             Txt21.MaxLength = 11
-            Txt21.Text = VB.Format(VB.Val(Txt21.Text), "###,###,##0")
+            Txt21.Text = VB.Format(VB.Val(VB.Replace(Txt21.Text, ",", "")), "###,###,##0")
             Txt21.ForeColor = System.Drawing.Color.Black
             GoTo EventExitSub
         Else
@@ -851,11 +851,11 @@ EventExitSub:
     Private Sub Txt22_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Txt22.TextChanged
     End Sub
     ''' <summary>
-    ''' Puts Txt22 into editing form. Val reads the displayed text, and the value is reprinted
-    ''' without grouping.
+    ''' Puts Txt22 into editing form. Val reads the displayed text without its grouping commas, and
+    ''' the value is reprinted without grouping.
     ''' </summary>
     Private Sub Txt22_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Txt22.Enter
-        Txt22.Text = VB.Format(VB.Val(Txt22.Text), "########0")
+        Txt22.Text = VB.Format(VB.Val(VB.Replace(Txt22.Text, ",", "")), "########0")
         Txt22.MaxLength = 9
         Txt22.ForeColor = System.Drawing.Color.Blue
         Txt22.SelectionStart = 0
@@ -899,10 +899,10 @@ EventExitSub:
             Txt22.Text = "0"
         End If
         If IsNumeric(Txt22.Text) Then
-            Mkt = VB.Val(Txt22.Text)
+            Mkt = VB.Val(VB.Replace(Txt22.Text, ",", ""))
 
             Txt22.MaxLength = 11
-            Txt22.Text = VB.Format(VB.Val(Txt22.Text), "###,###,##0")
+            Txt22.Text = VB.Format(VB.Val(VB.Replace(Txt22.Text, ",", "")), "###,###,##0")
             Txt22.ForeColor = System.Drawing.Color.Black
             GoTo EventExitSub
         Else
@@ -923,7 +923,7 @@ EventExitSub:
     ''' Same editing form for Txt23, with typing capped at nine characters.
     ''' </summary>
     Private Sub Txt23_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Txt23.Enter
-        Txt23.Text = VB.Format(VB.Val(Txt23.Text), "########0")
+        Txt23.Text = VB.Format(VB.Val(VB.Replace(Txt23.Text, ",", "")), "########0")
         Txt23.MaxLength = 9
         Txt23.ForeColor = System.Drawing.Color.Blue
         Txt23.SelectionStart = 0
@@ -966,10 +966,10 @@ EventExitSub:
             Txt23.Text = "0"
         End If
         If IsNumeric(Txt23.Text) Then
-            Con = VB.Val(Txt23.Text)
+            Con = VB.Val(VB.Replace(Txt23.Text, ",", ""))
 
             Txt23.MaxLength = 11
-            Txt23.Text = VB.Format(VB.Val(Txt23.Text), "###,###,##0")
+            Txt23.Text = VB.Format(VB.Val(VB.Replace(Txt23.Text, ",", "")), "###,###,##0")
             Txt23.ForeColor = System.Drawing.Color.Black
             GoTo EventExitSub
         Else
@@ -990,7 +990,7 @@ EventExitSub:
     ''' Txt24 gets the same bare-digit editing form and select-all as the earlier money boxes.
     ''' </summary>
     Private Sub Txt24_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Txt24.Enter
-        Txt24.Text = VB.Format(VB.Val(Txt24.Text), "########0")
+        Txt24.Text = VB.Format(VB.Val(VB.Replace(Txt24.Text, ",", "")), "########0")
         Txt24.MaxLength = 9
         Txt24.ForeColor = System.Drawing.Color.Blue
         Txt24.SelectionStart = 0

@@ -76,9 +76,9 @@ Partial Public Class miroren_projsel
             MsgBox("Project has not been selected!", MsgBoxStyle.Information, " Project Selection ...")
         Else
             Me.Cursor = Cursors.WaitCursor
-            ' Takes 20 characters from position 98 and trims the padding to get the ID. Proj_ID
+            ' Takes 20 characters from position 99 and trims the padding to get the ID. Proj_ID
             ' must be set before Load_Project_info runs.
-            Proj_ID = Trim(Mid(Me.List1.Text, 98, 20))
+            Proj_ID = Trim(Mid(Me.List1.Text, 99, 20))
             Load_Project_info()
             Me.Close()
             Me.Cursor = Cursors.Default
@@ -103,7 +103,7 @@ Partial Public Class miroren_projsel
         If List1.SelectedIndex < 0 Then
             MsgBox("Project has not been selected!", MsgBoxStyle.Information, " Project Selection ...")
         Else
-            Proj_ID = Trim(Mid(Me.List1.Text, 98, 20))
+            Proj_ID = Trim(Mid(Me.List1.Text, 99, 20))
             Load_Project_info()
             ' Opens the editor modally, which changes Proj_ID without closing this dialog.
             miroren_projinfo.ShowDialog()
@@ -120,7 +120,7 @@ Partial Public Class miroren_projsel
         ' Works like OK, but does nothing silently when no row is selected.
         If List1.SelectedIndex < 0 Then Exit Sub
         Me.Cursor = Cursors.WaitCursor
-        Proj_ID = Trim(Mid(Me.List1.Text, 98, 20))
+        Proj_ID = Trim(Mid(Me.List1.Text, 99, 20))
         Load_Project_info()
         Me.Close()
         Me.Cursor = Cursors.Default

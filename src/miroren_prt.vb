@@ -9,9 +9,10 @@ Friend Class miroren_prt
 		' The wait cursor covers the checkbox reset and Set_Screen; the default cursor comes back
 		' once the defaults are in place.
 		Me.Cursor = System.Windows.Forms.Cursors.WaitCursor
-        ' Every dialog opens with only the SOLRITRO lease ticked and every other form cleared, so
-        ' choices from an earlier showing are never kept.
-        Chk_SOLRITRO.Checked = True
+        ' Every dialog opens with only the SOLRITRO lease ticked (when it was chosen at setup, as
+        ' Set_Screen then enables it) and every other form cleared, so choices from an earlier
+        ' showing are never kept.
+        Chk_SOLRITRO.Checked = (R_SOLRITRO = 1)
         Chk_Sec8.Checked = False
         Chk_Pet.Checked = False
         Chk_Rnt.Checked = False
@@ -91,6 +92,16 @@ Friend Class miroren_prt
 			End If
 		End If
 		Me.Close()
+	End Sub
+
+	''' <summary>
+	''' The window's close button closes the dialog without Cmd_Cancel, so the temporary report
+	''' database is removed here as well.
+	''' </summary>
+	Private Sub miroren_prt_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles MyBase.FormClosed
+		If RPT_MDB.Trim <> "" AndAlso System.IO.File.Exists(RPT_MDB) Then
+			My.Computer.FileSystem.DeleteFile(RPT_MDB, Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
+		End If
 	End Sub
 
 	''' <summary>

@@ -32,6 +32,23 @@ Public Class LeaseTests
     End Sub
 
     <Fact>
+    Public Sub Going_back_into_a_grouped_amount_keeps_its_value()
+        Dim F As miroren_lease = Support.Lease
+        F.Show()
+        Dim Boxes As TextBox() = {F.Txt17, F.Txt18, F.Txt19, F.Txt20, F.Txt21, F.Txt22, F.Txt23, F.Txt24}
+        For I As Integer = 0 To 7
+            ' Typed with its grouping, shown grouped, then entered and left again unchanged.
+            Boxes(I).Text = (I + 1) & ",234"
+            Support.Leave(Boxes(I))
+            Support.Enter(Boxes(I))
+            Assert.Equal((I + 1) & "234", Boxes(I).Text)
+            Support.Leave(Boxes(I))
+        Next
+        Assert.Equal({1234.0, 2234.0, 3234.0, 4234.0, 5234.0, 6234.0, 7234.0, 8234.0}, {GMC, Tnt_Rnt, Utl_Ref, Sec_Dep, Bas, Mkt, Con, Utl})
+        Assert.Equal("8,234", F.Txt24.Text)
+    End Sub
+
+    <Fact>
     Public Sub A_wrong_date_or_amount_gives_the_message_and_empties_the_box()
         Dim F As miroren_lease = Support.Lease
         F.Show()
@@ -65,6 +82,21 @@ Public Class LeaseTests
         Save_Tnt_Info()
         Assert.Equal(2.0, Tnt_ID)
         Assert.Empty(App.Messages)
+    End Sub
+
+    <Fact>
+    Public Sub A_failed_insert_is_reported_and_the_next_save_adds_the_tenant()
+        Dim F As miroren_lease = Support.Lease
+        F.Show()
+        Type_Lease(F)
+        App.Rows("RRHATXTNTINFO.MDB", "Create Trigger Full Before Insert On Tnt_Info Begin Select Raise(Abort, 'disk full'); End")
+        Save_Tnt_Info()
+        Assert.Single(App.Messages)
+        Assert.Equal({0.0, 1.0}, {Tnt_ID, CDbl(Cncl)})
+        App.Rows("RRHATXTNTINFO.MDB", "Drop Trigger Full")
+        Save_Tnt_Info()
+        Assert.Equal(1.0, Tnt_ID)
+        Assert.Equal(1, App.Rows("RRHATXTNTINFO.MDB", "Select * From Tnt_Info").Count)
     End Sub
 
     <Fact>

@@ -62,6 +62,16 @@ Public Class PrintTests
     End Sub
 
     <Fact>
+    Public Sub A_lease_form_not_chosen_at_setup_starts_unticked()
+        R_SOLRITRO = 0
+        F.Show()
+        Assert.False(F.Chk_SOLRITRO.Enabled Or F.Chk_SOLRITRO.Checked)
+        F.Chk_Pet.Checked = True
+        F.Cmd_OK.PerformClick()
+        Assert.StartsWith("Pet Policy & Rules", Shown)
+    End Sub
+
+    <Fact>
     Public Sub Chk_Reports_wants_a_form_and_only_one_for_the_monitor()
         F.Show()
         F.Chk_SOLRITRO.Checked = False

@@ -8,6 +8,15 @@ Public Class ProjectTests
 
     <Fact>
     Public Sub Choosing_a_project_loads_it_and_Cancel_puts_back_the_one_before()
+        ' A city that fills its whole column (46 characters) runs right up to the ID.
+        Proj_ID = 1
+        Load_Project_info()
+        Dim Editor As New miroren_projinfo
+        Editor.Show()
+        Editor.Txt_P_CSZ.Text = "Austin Travis County Northwest Hills, TX 78701"
+        Editor.Cmd_OK.PerformClick()
+        Proj_ID = 0
+
         Dim F As New miroren_projsel
         F.Show()
         Assert.Equal(2, F.List1.Items.Count)

@@ -95,6 +95,11 @@ Public Class Support
         Return T.Rows
     End Function
 
+    ''' <summary>Raises Enter on one box, as going back into it does.</summary>
+    Public Shared Sub Enter(ByVal Box As Control)
+        GetType(Control).GetMethod("OnEnter", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Box, New Object() {EventArgs.Empty})
+    End Sub
+
     ''' <summary>Raises Validating on one box, as leaving it does.</summary>
     Public Shared Sub Leave(ByVal Box As Control)
         GetType(Control).GetMethod("OnValidating", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Box, New Object() {New ComponentModel.CancelEventArgs()})
