@@ -71,8 +71,7 @@ Module miroren_Tnt
                 ' The fill gives A_Dta the table's columns so that NewRow has the right shape;
                 ' only the added row is written back.
                 A_Da.Fill(A_Ds, "Tnt_Info")
-                Dim A_Dta As New DataTable
-                A_Dta = A_Ds.Tables("Tnt_Info")
+                Dim A_Dta As DataTable = A_Ds.Tables("Tnt_Info")
                 Dim A_Dtw As DataRow = A_Dta.NewRow
                 ' The key comes from Get_Tnt_ID, so it is fixed before the insert rather than
                 ' assigned by the database.
@@ -141,12 +140,10 @@ Module miroren_Tnt
                 ' Find throws.
                 A_Da.FillSchema(A_Ds, SchemaType.Source, "Tnt_Info")
                 A_Da.Fill(A_Ds, "Tnt_Info")
-                Dim S_Dta As New DataTable
-                S_Dta = A_Ds.Tables("Tnt_Info")
-                Dim A_Dtw As DataRow = S_Dta.NewRow
+                Dim S_Dta As DataTable = A_Ds.Tables("Tnt_Info")
                 ' Find looks the row up by its primary key value; when no row has that key it
                 ' returns Nothing, so the next line raises an exception that the Catch shows.
-                A_Dtw = S_Dta.Rows.Find(Tnt_ID)
+                Dim A_Dtw As DataRow = S_Dta.Rows.Find(Tnt_ID)
                 A_Dtw.BeginEdit()
                 ' Tnt_ID is not assigned, because it is the key that located this row.
                 A_Dtw("Proj_ID") = Proj_ID

@@ -192,8 +192,7 @@ Module miroren_Verify
                 ' Existing rows are loaded only so the table carries the right columns for NewRow.
                 A_Da.Fill(A_Ds, "Sys_Info")
 
-                Dim A_Dt As New DataTable()
-                A_Dt = A_Ds.Tables("Sys_Info")
+                Dim A_Dt As DataTable = A_Ds.Tables("Sys_Info")
                 Dim A_Dr As DataRow = A_Dt.NewRow()
 
                 A_Dr("LAN") = LAN.Trim()
@@ -373,9 +372,8 @@ Module miroren_Verify
                 D_Da.FillSchema(Proj_Ds, SchemaType.Source, "Proj")
                 D_Da.Fill(Proj_Ds, "Proj")
 
-                Dim Proj_Dt As New DataTable()
-                Proj_Dt = Proj_Ds.Tables("Proj")
-                Dim Proj_Dr As DataRow = Proj_Dt.NewRow()
+                Dim Proj_Dt As DataTable = Proj_Ds.Tables("Proj")
+                Dim Proj_Dr As DataRow
                 For J = 0 To I - 1
                     Proj_Dr = Proj_Dt.NewRow()
                     Proj_Dr("ID") = Proj_ID(J)
@@ -502,9 +500,8 @@ Module miroren_Verify
                 Dim Tnt_Ds As New DataSet()
                 Tnt_Da.Fill(Tnt_Ds, "Tnt_Info")
 
-                Dim Tnt_Dt As New DataTable()
-                Tnt_Dt = Tnt_Ds.Tables("Tnt_Info")
-                Dim Tnt_Dr As DataRow = Tnt_Dt.NewRow()
+                Dim Tnt_Dt As DataTable = Tnt_Ds.Tables("Tnt_Info")
+                Dim Tnt_Dr As DataRow
                 ' With no rows read A_Cnt - 1 is -1 and nothing is inserted; the Double count is
                 ' converted for the Integer loop variable.
                 For I = 0 To A_Cnt - 1
@@ -911,9 +908,8 @@ Module miroren_Verify
                 Dim Tnt_Ds As New DataSet()
                 Tnt_Da.Fill(Tnt_Ds, "Tnt_Info")
 
-                Dim Tnt_Dt As New DataTable()
-                Tnt_Dt = Tnt_Ds.Tables("Tnt_Info")
-                Dim Tnt_Dr As DataRow = Tnt_Dt.NewRow()
+                Dim Tnt_Dt As DataTable = Tnt_Ds.Tables("Tnt_Info")
+                Dim Tnt_Dr As DataRow
                 For I = 0 To A_Cnt - 1
                     Tnt_Dr = Tnt_Dt.NewRow()
 

@@ -42,14 +42,12 @@ Partial Public Class miroren_lease
     End Sub
     ''' <summary>
     ''' Key code 38 is Up and 40 is Down, so the arrows step between Txt24, Txt25 and Txt26 in form
-    ''' order. Shift is computed but never read.
+    ''' order.
     ''' </summary>
     Private Sub Txt25_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles Txt25.KeyDown
-        Dim KeyCode As Short = eventArgs.KeyCode
-        Dim Shift As Short = eventArgs.KeyData \ &H10000
-        If KeyCode = 38 Then 'Up Arrow Pressed
+        If eventArgs.KeyCode = 38 Then 'Up Arrow Pressed
             Txt24.Focus()
-        ElseIf KeyCode = 40 Then 'Down Arrow Pressed
+        ElseIf eventArgs.KeyCode = 40 Then 'Down Arrow Pressed
             Txt26.Focus()
         End If
     End Sub
@@ -89,11 +87,9 @@ Partial Public Class miroren_lease
     ''' Same arrow navigation, linking Txt25 above and Txt27 below.
     ''' </summary>
     Private Sub Txt26_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles Txt26.KeyDown
-        Dim KeyCode As Short = eventArgs.KeyCode
-        Dim Shift As Short = eventArgs.KeyData \ &H10000
-        If KeyCode = 38 Then 'Up Arrow Pressed
+        If eventArgs.KeyCode = 38 Then 'Up Arrow Pressed
             Txt25.Focus()
-        ElseIf KeyCode = 40 Then 'Down Arrow Pressed
+        ElseIf eventArgs.KeyCode = 40 Then 'Down Arrow Pressed
             Txt27.Focus()
         End If
     End Sub
@@ -130,11 +126,9 @@ Partial Public Class miroren_lease
     ''' Down leaves this group and jumps to Txt5, so Txt27 is the last field of the contact chain.
     ''' </summary>
     Private Sub Txt27_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles Txt27.KeyDown
-        Dim KeyCode As Short = eventArgs.KeyCode
-        Dim Shift As Short = eventArgs.KeyData \ &H10000
-        If KeyCode = 38 Then 'Up Arrow Pressed
+        If eventArgs.KeyCode = 38 Then 'Up Arrow Pressed
             Txt26.Focus()
-        ElseIf KeyCode = 40 Then 'Down Arrow Pressed
+        ElseIf eventArgs.KeyCode = 40 Then 'Down Arrow Pressed
             Txt5.Focus()
         End If
     End Sub
@@ -171,11 +165,9 @@ Partial Public Class miroren_lease
     ''' Up returns to Txt16 and Down goes on to Txt29, placing this field between those two.
     ''' </summary>
     Private Sub Txt28_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles Txt28.KeyDown
-        Dim KeyCode As Short = eventArgs.KeyCode
-        Dim Shift As Short = eventArgs.KeyData \ &H10000
-        If KeyCode = 38 Then 'Up Arrow Pressed
+        If eventArgs.KeyCode = 38 Then 'Up Arrow Pressed
             Txt16.Focus()
-        ElseIf KeyCode = 40 Then 'Down Arrow Pressed
+        ElseIf eventArgs.KeyCode = 40 Then 'Down Arrow Pressed
             Txt29.Focus()
         End If
     End Sub
@@ -212,11 +204,9 @@ Partial Public Class miroren_lease
     ''' Down jumps to Txt7, so Txt29 ends the Txt16 chain.
     ''' </summary>
     Private Sub Txt29_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles Txt29.KeyDown
-        Dim KeyCode As Short = eventArgs.KeyCode
-        Dim Shift As Short = eventArgs.KeyData \ &H10000
-        If KeyCode = 38 Then 'Up Arrow Pressed
+        If eventArgs.KeyCode = 38 Then 'Up Arrow Pressed
             Txt28.Focus()
-        ElseIf KeyCode = 40 Then 'Down Arrow Pressed
+        ElseIf eventArgs.KeyCode = 40 Then 'Down Arrow Pressed
             Txt7.Focus()
         End If
     End Sub
@@ -311,7 +301,7 @@ Partial Public Class miroren_lease
         Me.Cursor = Cursors.WaitCursor
         ' Shell starts the executable in a normal, focused window and returns its process ID
         ' without waiting. The wait cursor therefore shows only while the launch is being started.
-        Dim returnValue As String = Shell(My.Application.Info.DirectoryPath & "\TeamViewerQS_x64.exe", 1)
+        Shell(My.Application.Info.DirectoryPath & "\TeamViewerQS_x64.exe", 1)
         Me.Cursor = Cursors.Default
     End Sub
     Private Sub Txt5_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Txt5.Enter
@@ -320,10 +310,9 @@ Partial Public Class miroren_lease
         Txt5.SelectionLength = Len(Txt5.Text)
     End Sub
     Private Sub Txt5_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles Txt5.KeyDown
-        Dim KeyCode As Short = eventArgs.KeyCode
-        If KeyCode = 38 Then 'Up Arrow Pressed
+        If eventArgs.KeyCode = 38 Then 'Up Arrow Pressed
             Txt27.Focus()
-        ElseIf KeyCode = 40 Then 'Down Arrow Pressed
+        ElseIf eventArgs.KeyCode = 40 Then 'Down Arrow Pressed
             Txt6.Focus()
         End If
     End Sub
@@ -348,10 +337,9 @@ Partial Public Class miroren_lease
         Txt6.SelectionLength = Len(Txt6.Text)
     End Sub
     Private Sub Txt6_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles Txt6.KeyDown
-        Dim KeyCode As Short = eventArgs.KeyCode
-        If KeyCode = 38 Then 'Up Arrow Pressed
+        If eventArgs.KeyCode = 38 Then 'Up Arrow Pressed
             Txt5.Focus()
-        ElseIf KeyCode = 40 Then 'Down Arrow Pressed
+        ElseIf eventArgs.KeyCode = 40 Then 'Down Arrow Pressed
             Txt9.Focus()
         End If
     End Sub
@@ -376,10 +364,9 @@ Partial Public Class miroren_lease
         Txt7.SelectionLength = Len(Txt7.Text)
     End Sub
     Private Sub Txt7_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles Txt7.KeyDown
-        Dim KeyCode As Short = eventArgs.KeyCode
-        If KeyCode = 38 Then 'Up Arrow Pressed
+        If eventArgs.KeyCode = 38 Then 'Up Arrow Pressed
             Txt29.Focus()
-        ElseIf KeyCode = 40 Then 'Down Arrow Pressed
+        ElseIf eventArgs.KeyCode = 40 Then 'Down Arrow Pressed
             Txt8.Focus()
         End If
     End Sub
@@ -423,10 +410,9 @@ Partial Public Class miroren_lease
         Txt8.SelectionLength = Len(Txt8.Text)
     End Sub
     Private Sub Txt8_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles Txt8.KeyDown
-        Dim KeyCode As Short = eventArgs.KeyCode
-        If KeyCode = 38 Then 'Up Arrow Pressed
+        If eventArgs.KeyCode = 38 Then 'Up Arrow Pressed
             Txt7.Focus()
-        ElseIf KeyCode = 40 Then 'Down Arrow Pressed
+        ElseIf eventArgs.KeyCode = 40 Then 'Down Arrow Pressed
             Txt17.Focus()
         End If
     End Sub

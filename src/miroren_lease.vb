@@ -73,14 +73,11 @@ EventExitSub:
     ''' Txt10. Any other key reaches the text box normally.
     ''' </summary>
     Private Sub Txt9_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles Txt9.KeyDown
-        Dim KeyCode As Short = eventArgs.KeyCode
-        Dim Shift As Short = eventArgs.KeyData \ &H10000
-
-        If KeyCode = 38 Then
+        If eventArgs.KeyCode = 38 Then
             Txt6.Focus()
             Exit Sub
         End If
-        If KeyCode = 40 Then
+        If eventArgs.KeyCode = 40 Then
             Txt10.Focus()
         End If
     End Sub
@@ -132,14 +129,11 @@ EventExitSub:
     ''' Txt10 sits between Txt9 (Up) and Txt11 (Down) in the text chain.
     ''' </summary>
     Private Sub Txt10_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles Txt10.KeyDown
-        Dim KeyCode As Short = eventArgs.KeyCode
-        Dim Shift As Short = eventArgs.KeyData \ &H10000
-
-        If KeyCode = 38 Then
+        If eventArgs.KeyCode = 38 Then
             Txt9.Focus()
             Exit Sub
         End If
-        If KeyCode = 40 Then
+        If eventArgs.KeyCode = 40 Then
             Txt11.Focus()
         End If
     End Sub
@@ -187,14 +181,11 @@ EventExitSub:
     ''' Up goes back to Txt10 and Down goes on to Txt11's successor, Txt12.
     ''' </summary>
     Private Sub Txt11_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles Txt11.KeyDown
-        Dim KeyCode As Short = eventArgs.KeyCode
-        Dim Shift As Short = eventArgs.KeyData \ &H10000
-
-        If KeyCode = 38 Then
+        If eventArgs.KeyCode = 38 Then
             Txt10.Focus()
             Exit Sub
         End If
-        If KeyCode = 40 Then
+        If eventArgs.KeyCode = 40 Then
             Txt12.Focus()
         End If
     End Sub
@@ -244,14 +235,11 @@ EventExitSub:
     ''' Txt12 links to Txt11 above and Txt13 below.
     ''' </summary>
     Private Sub Txt12_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles Txt12.KeyDown
-        Dim KeyCode As Short = eventArgs.KeyCode
-        Dim Shift As Short = eventArgs.KeyData \ &H10000
-
-        If KeyCode = 38 Then
+        If eventArgs.KeyCode = 38 Then
             Txt11.Focus()
             Exit Sub
         End If
-        If KeyCode = 40 Then
+        If eventArgs.KeyCode = 40 Then
             Txt13.Focus()
         End If
     End Sub
@@ -300,14 +288,11 @@ EventExitSub:
     ''' Up returns to Txt12 and Down moves to Txt14.
     ''' </summary>
     Private Sub Txt13_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles Txt13.KeyDown
-        Dim KeyCode As Short = eventArgs.KeyCode
-        Dim Shift As Short = eventArgs.KeyData \ &H10000
-
-        If KeyCode = 38 Then
+        If eventArgs.KeyCode = 38 Then
             Txt12.Focus()
             Exit Sub
         End If
-        If KeyCode = 40 Then
+        If eventArgs.KeyCode = 40 Then
             Txt14.Focus()
         End If
     End Sub
@@ -355,14 +340,11 @@ EventExitSub:
     ''' Txt14 links to Txt13 above and Txt15 below.
     ''' </summary>
     Private Sub Txt14_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles Txt14.KeyDown
-        Dim KeyCode As Short = eventArgs.KeyCode
-        Dim Shift As Short = eventArgs.KeyData \ &H10000
-
-        If KeyCode = 38 Then
+        If eventArgs.KeyCode = 38 Then
             Txt13.Focus()
             Exit Sub
         End If
-        If KeyCode = 40 Then
+        If eventArgs.KeyCode = 40 Then
             Txt15.Focus()
         End If
     End Sub
@@ -410,14 +392,11 @@ EventExitSub:
     ''' Up goes to Txt14 and Down goes to Txt16.
     ''' </summary>
     Private Sub Txt15_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles Txt15.KeyDown
-        Dim KeyCode As Short = eventArgs.KeyCode
-        Dim Shift As Short = eventArgs.KeyData \ &H10000
-
-        If KeyCode = 38 Then
+        If eventArgs.KeyCode = 38 Then
             Txt14.Focus()
             Exit Sub
         End If
-        If KeyCode = 40 Then
+        If eventArgs.KeyCode = 40 Then
             Txt16.Focus()
         End If
     End Sub
@@ -465,14 +444,11 @@ EventExitSub:
     ''' Txt16 ends the text chain. Down leaves it for Txt28, and Up returns to Txt15.
     ''' </summary>
     Private Sub Txt16_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles Txt16.KeyDown
-        Dim KeyCode As Short = eventArgs.KeyCode
-        Dim Shift As Short = eventArgs.KeyData \ &H10000
-
-        If KeyCode = 38 Then
+        If eventArgs.KeyCode = 38 Then
             Txt15.Focus()
             Exit Sub
         End If
-        If KeyCode = 40 Then
+        If eventArgs.KeyCode = 40 Then
             Txt28.Focus()
         End If
     End Sub
@@ -523,14 +499,11 @@ EventExitSub:
     ''' Up from the first money box goes back to the date box Txt8, and Down goes to Txt18.
     ''' </summary>
     Private Sub Txt17_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles Txt17.KeyDown
-        Dim KeyCode As Short = eventArgs.KeyCode
-        Dim Shift As Short = eventArgs.KeyData \ &H10000
-
-        If KeyCode = 38 Then
+        If eventArgs.KeyCode = 38 Then
             Txt8.Focus()
             Exit Sub
         End If
-        If KeyCode = 40 Then
+        If eventArgs.KeyCode = 40 Then
             Txt18.Focus()
         End If
     End Sub
@@ -593,14 +566,11 @@ EventExitSub:
     ''' Txt18 links to Txt17 above and Txt19 below.
     ''' </summary>
     Private Sub Txt18_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles Txt18.KeyDown
-        Dim KeyCode As Short = eventArgs.KeyCode
-        Dim Shift As Short = eventArgs.KeyData \ &H10000
-
-        If KeyCode = 38 Then
+        If eventArgs.KeyCode = 38 Then
             Txt17.Focus()
             Exit Sub
         End If
-        If KeyCode = 40 Then
+        If eventArgs.KeyCode = 40 Then
             Txt19.Focus()
         End If
     End Sub
@@ -662,14 +632,11 @@ EventExitSub:
     ''' Up goes to Txt18 and Down goes to Txt20.
     ''' </summary>
     Private Sub Txt19_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles Txt19.KeyDown
-        Dim KeyCode As Short = eventArgs.KeyCode
-        Dim Shift As Short = eventArgs.KeyData \ &H10000
-
-        If KeyCode = 38 Then
+        If eventArgs.KeyCode = 38 Then
             Txt18.Focus()
             Exit Sub
         End If
-        If KeyCode = 40 Then
+        If eventArgs.KeyCode = 40 Then
             Txt20.Focus()
         End If
     End Sub
@@ -730,14 +697,11 @@ EventExitSub:
     ''' Txt20 links to Txt19 above and Txt21 below.
     ''' </summary>
     Private Sub Txt20_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles Txt20.KeyDown
-        Dim KeyCode As Short = eventArgs.KeyCode
-        Dim Shift As Short = eventArgs.KeyData \ &H10000
-
-        If KeyCode = 38 Then
+        If eventArgs.KeyCode = 38 Then
             Txt19.Focus()
             Exit Sub
         End If
-        If KeyCode = 40 Then
+        If eventArgs.KeyCode = 40 Then
             Txt21.Focus()
         End If
     End Sub
@@ -797,14 +761,11 @@ EventExitSub:
     ''' Up goes to Txt20 and Down goes to Txt22.
     ''' </summary>
     Private Sub Txt21_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles Txt21.KeyDown
-        Dim KeyCode As Short = eventArgs.KeyCode
-        Dim Shift As Short = eventArgs.KeyData \ &H10000
-
-        If KeyCode = 38 Then
+        If eventArgs.KeyCode = 38 Then
             Txt20.Focus()
             Exit Sub
         End If
-        If KeyCode = 40 Then
+        If eventArgs.KeyCode = 40 Then
             Txt22.Focus()
         End If
     End Sub
@@ -865,14 +826,11 @@ EventExitSub:
     ''' Txt22 links to Txt21 above and Txt23 below.
     ''' </summary>
     Private Sub Txt22_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles Txt22.KeyDown
-        Dim KeyCode As Short = eventArgs.KeyCode
-        Dim Shift As Short = eventArgs.KeyData \ &H10000
-
-        If KeyCode = 38 Then
+        If eventArgs.KeyCode = 38 Then
             Txt21.Focus()
             Exit Sub
         End If
-        If KeyCode = 40 Then
+        If eventArgs.KeyCode = 40 Then
             Txt23.Focus()
         End If
     End Sub
@@ -933,14 +891,11 @@ EventExitSub:
     ''' Up goes to Txt22 and Down goes to Txt24.
     ''' </summary>
     Private Sub Txt23_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles Txt23.KeyDown
-        Dim KeyCode As Short = eventArgs.KeyCode
-        Dim Shift As Short = eventArgs.KeyData \ &H10000
-
-        If KeyCode = 38 Then
+        If eventArgs.KeyCode = 38 Then
             Txt22.Focus()
             Exit Sub
         End If
-        If KeyCode = 40 Then
+        If eventArgs.KeyCode = 40 Then
             Txt24.Focus()
         End If
     End Sub
@@ -1000,14 +955,11 @@ EventExitSub:
     ''' Up returns to Txt23 and Down moves to Txt25, the last box in the money chain.
     ''' </summary>
     Private Sub Txt24_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles Txt24.KeyDown
-        Dim KeyCode As Short = eventArgs.KeyCode
-        Dim Shift As Short = eventArgs.KeyData \ &H10000
-
-        If KeyCode = 38 Then
+        If eventArgs.KeyCode = 38 Then
             Txt23.Focus()
             Exit Sub
         End If
-        If KeyCode = 40 Then
+        If eventArgs.KeyCode = 40 Then
             Txt25.Focus()
         End If
     End Sub

@@ -230,8 +230,7 @@ Friend Class miroren_prt
                 ' Fill loads the Rpt table's columns so NewRow has every field named below; an
                 ' unknown column name makes the indexer throw, and the Catch reports it.
                 SQL_Rec.Fill(SQL_DS, "Rpt")
-                Dim SQL_DT = New DataTable
-                SQL_DT = SQL_DS.Tables("Rpt")
+                Dim SQL_DT = SQL_DS.Tables("Rpt")
                 Dim SQL_DR As DataRow = SQL_DT.NewRow
                 SQL_DR("LAN") = LAN
                 SQL_DR("Project") = Proj_Name
