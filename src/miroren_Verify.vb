@@ -570,33 +570,32 @@ Module miroren_Verify
 
         Cncl = 0
         If Trim(Unit_No) = "" THEN
-            ' 64 + 0 selects the information icon with only an OK button.
-            MsgBox("Unit Number has not been entered!", 64 + 0, " Entry Validation ...")
+            MsgBox("Unit Number has not been entered!", MsgBoxStyle.Information, " Entry Validation ...")
             Cncl = 1
         ElseIf Trim(Unit_Add) = ""
-            MsgBox("Unit Address has not been entered!", 64 + 0, " Entry Validation ...")
+            MsgBox("Unit Address has not been entered!", MsgBoxStyle.Information, " Entry Validation ...")
             Cncl = 1
         ElseIf Trim(Eff_Dt) = ""
-            MsgBox("Lease Effective Date has not been entered!", 64 + 0, " Entry Validation ...")
+            MsgBox("Lease Effective Date has not been entered!", MsgBoxStyle.Information, " Entry Validation ...")
             Cncl = 1
         ElseIf Trim(End_Dt) = ""
-           MsgBox("Lease Ending Date has not been entered!", 64 + 0, " Entry Validation ...")
+           MsgBox("Lease Ending Date has not been entered!", MsgBoxStyle.Information, " Entry Validation ...")
             Cncl = 1
         ElseIf Trim(Tnt1) = ""
-            MsgBox("Head Tenant Name has not been entered!", 64 + 0, " Entry Validation ...")
+            MsgBox("Head Tenant Name has not been entered!", MsgBoxStyle.Information, " Entry Validation ...")
             Cncl = 1
         ElseIf Trim(Con_Per) = ""
-            MsgBox("Person to Contact has not been entered!", 64 + 0, " Entry Validation ...")
+            MsgBox("Person to Contact has not been entered!", MsgBoxStyle.Information, " Entry Validation ...")
             Cncl = 1
         ElseIf Trim(Con_Add) = ""
-            MsgBox("Contact Address has not been entered!", 64 + 0, " Entry Validation ...")
+            MsgBox("Contact Address has not been entered!", MsgBoxStyle.Information, " Entry Validation ...")
             Cncl = 1
         ElseIf Trim(Con_Fon) = ""
-            MsgBox("Contact Phone Number has not been entered!", 64 + 0, " Entry Validation ...")
+            MsgBox("Contact Phone Number has not been entered!", MsgBoxStyle.Information, " Entry Validation ...")
             Cncl = 1
 
         Elseif Bas + Mkt + Con + Utl = 0.0
-            MsgBox("Rent Rates have not been entered!", 64 + 0, " Entry Validation ...")
+            MsgBox("Rent Rates have not been entered!", MsgBoxStyle.Information, " Entry Validation ...")
             Cncl = 1
         Else
             Call Sort_Tenant() 
@@ -689,7 +688,7 @@ Module miroren_Verify
            miroren_prt.Chk_Pet.CheckState = CheckState.Unchecked And miroren_prt.Chk_Rnt.CheckState = CheckState.Unchecked And _
            miroren_prt.Chk_Emp.CheckState = CheckState.Unchecked And miroren_prt.Chk_Bank.CheckState = CheckState.Unchecked And _
            miroren_prt.Chk_Ver.CheckState = CheckState.Unchecked Then
-            MsgBox("No Report(s) have been selected!", 48 + 0, " Report Selection ...")
+            MsgBox("No Report(s) have been selected!", MsgBoxStyle.Exclamation, " Report Selection ...")
             Cncl = 1
         Else
             ' With Des at 0 the selection is limited to one report, per the message below; other
@@ -719,7 +718,7 @@ Module miroren_Verify
 
                 ' Example: Sec8 and Pet checked give I_Sts 2, so the selection is refused.
                 If I_Sts > 1 Then
-                    MsgBox("Only one Report can been selected for monitor display!", 48 + 0, " Report Selection ...")
+                    MsgBox("Only one Report can been selected for monitor display!", MsgBoxStyle.Exclamation, " Report Selection ...")
                     Cncl = 1
                 End If    
             End If

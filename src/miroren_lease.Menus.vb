@@ -41,13 +41,12 @@ Partial Public Class miroren_lease
         Txt25.SelectionLength = Len(Txt25.Text)
     End Sub
     ''' <summary>
-    ''' Key code 38 is Up and 40 is Down, so the arrows step between Txt24, Txt25 and Txt26 in form
-    ''' order.
+    ''' The Up and Down arrows step between Txt24, Txt25 and Txt26 in form order.
     ''' </summary>
     Private Sub Txt25_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles Txt25.KeyDown
-        If eventArgs.KeyCode = 38 Then 'Up Arrow Pressed
+        If eventArgs.KeyCode = Keys.Up Then 'Up Arrow Pressed
             Txt24.Focus()
-        ElseIf eventArgs.KeyCode = 40 Then 'Down Arrow Pressed
+        ElseIf eventArgs.KeyCode = Keys.Down Then 'Down Arrow Pressed
             Txt26.Focus()
         End If
     End Sub
@@ -58,7 +57,7 @@ Partial Public Class miroren_lease
     ''' </summary>
     Private Sub Txt25_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Txt25.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-        If KeyAscii = 13 Then
+        If KeyAscii = Keys.Return Then
             Txt26.Focus()
             KeyAscii = 0
         End If
@@ -87,9 +86,9 @@ Partial Public Class miroren_lease
     ''' Same arrow navigation, linking Txt25 above and Txt27 below.
     ''' </summary>
     Private Sub Txt26_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles Txt26.KeyDown
-        If eventArgs.KeyCode = 38 Then 'Up Arrow Pressed
+        If eventArgs.KeyCode = Keys.Up Then 'Up Arrow Pressed
             Txt25.Focus()
-        ElseIf eventArgs.KeyCode = 40 Then 'Down Arrow Pressed
+        ElseIf eventArgs.KeyCode = Keys.Down Then 'Down Arrow Pressed
             Txt27.Focus()
         End If
     End Sub
@@ -98,7 +97,7 @@ Partial Public Class miroren_lease
     ''' </summary>
     Private Sub Txt26_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Txt26.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-        If KeyAscii = 13 Then
+        If KeyAscii = Keys.Return Then
             Txt27.Focus()
             KeyAscii = 0
         End If
@@ -126,9 +125,9 @@ Partial Public Class miroren_lease
     ''' Down leaves this group and jumps to Txt5, so Txt27 is the last field of the contact chain.
     ''' </summary>
     Private Sub Txt27_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles Txt27.KeyDown
-        If eventArgs.KeyCode = 38 Then 'Up Arrow Pressed
+        If eventArgs.KeyCode = Keys.Up Then 'Up Arrow Pressed
             Txt26.Focus()
-        ElseIf eventArgs.KeyCode = 40 Then 'Down Arrow Pressed
+        ElseIf eventArgs.KeyCode = Keys.Down Then 'Down Arrow Pressed
             Txt5.Focus()
         End If
     End Sub
@@ -137,7 +136,7 @@ Partial Public Class miroren_lease
     ''' </summary>
     Private Sub Txt27_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Txt27.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-        If KeyAscii = 13 Then
+        If KeyAscii = Keys.Return Then
             Txt5.Focus()
             KeyAscii = 0
         End If
@@ -165,9 +164,9 @@ Partial Public Class miroren_lease
     ''' Up returns to Txt16 and Down goes on to Txt29, placing this field between those two.
     ''' </summary>
     Private Sub Txt28_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles Txt28.KeyDown
-        If eventArgs.KeyCode = 38 Then 'Up Arrow Pressed
+        If eventArgs.KeyCode = Keys.Up Then 'Up Arrow Pressed
             Txt16.Focus()
-        ElseIf eventArgs.KeyCode = 40 Then 'Down Arrow Pressed
+        ElseIf eventArgs.KeyCode = Keys.Down Then 'Down Arrow Pressed
             Txt29.Focus()
         End If
     End Sub
@@ -176,7 +175,7 @@ Partial Public Class miroren_lease
     ''' </summary>
     Private Sub Txt28_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Txt28.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-        If KeyAscii = 13 Then
+        If KeyAscii = Keys.Return Then
             Txt29.Focus()
             KeyAscii = 0
         End If
@@ -204,9 +203,9 @@ Partial Public Class miroren_lease
     ''' Down jumps to Txt7, so Txt29 ends the Txt16 chain.
     ''' </summary>
     Private Sub Txt29_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles Txt29.KeyDown
-        If eventArgs.KeyCode = 38 Then 'Up Arrow Pressed
+        If eventArgs.KeyCode = Keys.Up Then 'Up Arrow Pressed
             Txt28.Focus()
-        ElseIf eventArgs.KeyCode = 40 Then 'Down Arrow Pressed
+        ElseIf eventArgs.KeyCode = Keys.Down Then 'Down Arrow Pressed
             Txt7.Focus()
         End If
     End Sub
@@ -215,7 +214,7 @@ Partial Public Class miroren_lease
     ''' </summary>
     Private Sub Txt29_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Txt29.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-        If KeyAscii = 13 Then
+        If KeyAscii = Keys.Return Then
             Txt7.Focus()
             KeyAscii = 0
         End If
@@ -301,7 +300,7 @@ Partial Public Class miroren_lease
         Me.Cursor = Cursors.WaitCursor
         ' Shell starts the executable in a normal, focused window and returns its process ID
         ' without waiting. The wait cursor therefore shows only while the launch is being started.
-        Shell(My.Application.Info.DirectoryPath & "\TeamViewerQS_x64.exe", 1)
+        Shell(My.Application.Info.DirectoryPath & "\TeamViewerQS_x64.exe", AppWinStyle.NormalFocus)
         Me.Cursor = Cursors.Default
     End Sub
     Private Sub Txt5_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Txt5.Enter
@@ -310,15 +309,15 @@ Partial Public Class miroren_lease
         Txt5.SelectionLength = Len(Txt5.Text)
     End Sub
     Private Sub Txt5_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles Txt5.KeyDown
-        If eventArgs.KeyCode = 38 Then 'Up Arrow Pressed
+        If eventArgs.KeyCode = Keys.Up Then 'Up Arrow Pressed
             Txt27.Focus()
-        ElseIf eventArgs.KeyCode = 40 Then 'Down Arrow Pressed
+        ElseIf eventArgs.KeyCode = Keys.Down Then 'Down Arrow Pressed
             Txt6.Focus()
         End If
     End Sub
     Private Sub Txt5_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Txt5.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-        If KeyAscii = 13 Then
+        If KeyAscii = Keys.Return Then
             Txt6.Focus()
             KeyAscii = 0
         End If
@@ -337,15 +336,15 @@ Partial Public Class miroren_lease
         Txt6.SelectionLength = Len(Txt6.Text)
     End Sub
     Private Sub Txt6_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles Txt6.KeyDown
-        If eventArgs.KeyCode = 38 Then 'Up Arrow Pressed
+        If eventArgs.KeyCode = Keys.Up Then 'Up Arrow Pressed
             Txt5.Focus()
-        ElseIf eventArgs.KeyCode = 40 Then 'Down Arrow Pressed
+        ElseIf eventArgs.KeyCode = Keys.Down Then 'Down Arrow Pressed
             Txt9.Focus()
         End If
     End Sub
     Private Sub Txt6_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Txt6.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-        If KeyAscii = 13 Then
+        If KeyAscii = Keys.Return Then
             Txt9.Focus()
             KeyAscii = 0
         End If
@@ -364,15 +363,15 @@ Partial Public Class miroren_lease
         Txt7.SelectionLength = Len(Txt7.Text)
     End Sub
     Private Sub Txt7_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles Txt7.KeyDown
-        If eventArgs.KeyCode = 38 Then 'Up Arrow Pressed
+        If eventArgs.KeyCode = Keys.Up Then 'Up Arrow Pressed
             Txt29.Focus()
-        ElseIf eventArgs.KeyCode = 40 Then 'Down Arrow Pressed
+        ElseIf eventArgs.KeyCode = Keys.Down Then 'Down Arrow Pressed
             Txt8.Focus()
         End If
     End Sub
     Private Sub Txt7_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Txt7.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-        If KeyAscii = 13 Then
+        If KeyAscii = Keys.Return Then
             Txt8.Focus()
             KeyAscii = 0
         End If
@@ -410,15 +409,15 @@ Partial Public Class miroren_lease
         Txt8.SelectionLength = Len(Txt8.Text)
     End Sub
     Private Sub Txt8_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles Txt8.KeyDown
-        If eventArgs.KeyCode = 38 Then 'Up Arrow Pressed
+        If eventArgs.KeyCode = Keys.Up Then 'Up Arrow Pressed
             Txt7.Focus()
-        ElseIf eventArgs.KeyCode = 40 Then 'Down Arrow Pressed
+        ElseIf eventArgs.KeyCode = Keys.Down Then 'Down Arrow Pressed
             Txt17.Focus()
         End If
     End Sub
     Private Sub Txt8_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Txt8.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-        If KeyAscii = 13 Then
+        If KeyAscii = Keys.Return Then
             Txt17.Focus()
             KeyAscii = 0
         End If

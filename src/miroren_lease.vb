@@ -69,15 +69,14 @@ EventExitSub:
 
     End Sub
     ''' <summary>
-    ''' Key code 38 is the Up arrow and 40 is Down. Up returns focus to Txt6 and Down moves it to
-    ''' Txt10. Any other key reaches the text box normally.
+    ''' Up returns focus to Txt6 and Down moves it to Txt10. Any other key reaches the text box normally.
     ''' </summary>
     Private Sub Txt9_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles Txt9.KeyDown
-        If eventArgs.KeyCode = 38 Then
+        If eventArgs.KeyCode = Keys.Up Then
             Txt6.Focus()
             Exit Sub
         End If
-        If eventArgs.KeyCode = 40 Then
+        If eventArgs.KeyCode = Keys.Down Then
             Txt10.Focus()
         End If
     End Sub
@@ -88,7 +87,7 @@ EventExitSub:
     ''' </summary>
     Private Sub Txt9_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Txt9.KeyPress
         Dim KeyAscii As Short = VB.Asc(eventArgs.KeyChar)
-        If KeyAscii = 13 Then
+        If KeyAscii = Keys.Return Then
             Txt10.Focus()
             KeyAscii = 0
         End If
@@ -129,11 +128,11 @@ EventExitSub:
     ''' Txt10 sits between Txt9 (Up) and Txt11 (Down) in the text chain.
     ''' </summary>
     Private Sub Txt10_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles Txt10.KeyDown
-        If eventArgs.KeyCode = 38 Then
+        If eventArgs.KeyCode = Keys.Up Then
             Txt9.Focus()
             Exit Sub
         End If
-        If eventArgs.KeyCode = 40 Then
+        If eventArgs.KeyCode = Keys.Down Then
             Txt11.Focus()
         End If
     End Sub
@@ -142,7 +141,7 @@ EventExitSub:
     ''' </summary>
     Private Sub Txt10_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Txt10.KeyPress
         Dim KeyAscii As Short = VB.Asc(eventArgs.KeyChar)
-        If KeyAscii = 13 Then
+        If KeyAscii = Keys.Return Then
             Txt11.Focus()
             KeyAscii = 0
         End If
@@ -181,11 +180,11 @@ EventExitSub:
     ''' Up goes back to Txt10 and Down goes on to Txt11's successor, Txt12.
     ''' </summary>
     Private Sub Txt11_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles Txt11.KeyDown
-        If eventArgs.KeyCode = 38 Then
+        If eventArgs.KeyCode = Keys.Up Then
             Txt10.Focus()
             Exit Sub
         End If
-        If eventArgs.KeyCode = 40 Then
+        If eventArgs.KeyCode = Keys.Down Then
             Txt12.Focus()
         End If
     End Sub
@@ -195,7 +194,7 @@ EventExitSub:
     ''' </summary>
     Private Sub Txt11_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Txt11.KeyPress
         Dim KeyAscii As Short = VB.Asc(eventArgs.KeyChar)
-        If KeyAscii = 13 Then
+        If KeyAscii = Keys.Return Then
             Txt12.Focus()
             KeyAscii = 0
         End If
@@ -235,11 +234,11 @@ EventExitSub:
     ''' Txt12 links to Txt11 above and Txt13 below.
     ''' </summary>
     Private Sub Txt12_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles Txt12.KeyDown
-        If eventArgs.KeyCode = 38 Then
+        If eventArgs.KeyCode = Keys.Up Then
             Txt11.Focus()
             Exit Sub
         End If
-        If eventArgs.KeyCode = 40 Then
+        If eventArgs.KeyCode = Keys.Down Then
             Txt13.Focus()
         End If
     End Sub
@@ -248,7 +247,7 @@ EventExitSub:
     ''' </summary>
     Private Sub Txt12_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Txt12.KeyPress
         Dim KeyAscii As Short = VB.Asc(eventArgs.KeyChar)
-        If KeyAscii = 13 Then
+        If KeyAscii = Keys.Return Then
             Txt13.Focus()
             KeyAscii = 0
         End If
@@ -288,11 +287,11 @@ EventExitSub:
     ''' Up returns to Txt12 and Down moves to Txt14.
     ''' </summary>
     Private Sub Txt13_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles Txt13.KeyDown
-        If eventArgs.KeyCode = 38 Then
+        If eventArgs.KeyCode = Keys.Up Then
             Txt12.Focus()
             Exit Sub
         End If
-        If eventArgs.KeyCode = 40 Then
+        If eventArgs.KeyCode = Keys.Down Then
             Txt14.Focus()
         End If
     End Sub
@@ -301,7 +300,7 @@ EventExitSub:
     ''' </summary>
     Private Sub Txt13_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Txt13.KeyPress
         Dim KeyAscii As Short = VB.Asc(eventArgs.KeyChar)
-        If KeyAscii = 13 Then
+        If KeyAscii = Keys.Return Then
             Txt14.Focus()
             KeyAscii = 0
         End If
@@ -340,11 +339,11 @@ EventExitSub:
     ''' Txt14 links to Txt13 above and Txt15 below.
     ''' </summary>
     Private Sub Txt14_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles Txt14.KeyDown
-        If eventArgs.KeyCode = 38 Then
+        If eventArgs.KeyCode = Keys.Up Then
             Txt13.Focus()
             Exit Sub
         End If
-        If eventArgs.KeyCode = 40 Then
+        If eventArgs.KeyCode = Keys.Down Then
             Txt15.Focus()
         End If
     End Sub
@@ -353,7 +352,7 @@ EventExitSub:
     ''' </summary>
     Private Sub Txt14_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Txt14.KeyPress
         Dim KeyAscii As Short = VB.Asc(eventArgs.KeyChar)
-        If KeyAscii = 13 Then
+        If KeyAscii = Keys.Return Then
             Txt15.Focus()
             KeyAscii = 0
         End If
@@ -392,11 +391,11 @@ EventExitSub:
     ''' Up goes to Txt14 and Down goes to Txt16.
     ''' </summary>
     Private Sub Txt15_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles Txt15.KeyDown
-        If eventArgs.KeyCode = 38 Then
+        If eventArgs.KeyCode = Keys.Up Then
             Txt14.Focus()
             Exit Sub
         End If
-        If eventArgs.KeyCode = 40 Then
+        If eventArgs.KeyCode = Keys.Down Then
             Txt16.Focus()
         End If
     End Sub
@@ -405,7 +404,7 @@ EventExitSub:
     ''' </summary>
     Private Sub Txt15_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Txt15.KeyPress
         Dim KeyAscii As Short = VB.Asc(eventArgs.KeyChar)
-        If KeyAscii = 13 Then
+        If KeyAscii = Keys.Return Then
             Txt16.Focus()
             KeyAscii = 0
         End If
@@ -444,11 +443,11 @@ EventExitSub:
     ''' Txt16 ends the text chain. Down leaves it for Txt28, and Up returns to Txt15.
     ''' </summary>
     Private Sub Txt16_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles Txt16.KeyDown
-        If eventArgs.KeyCode = 38 Then
+        If eventArgs.KeyCode = Keys.Up Then
             Txt15.Focus()
             Exit Sub
         End If
-        If eventArgs.KeyCode = 40 Then
+        If eventArgs.KeyCode = Keys.Down Then
             Txt28.Focus()
         End If
     End Sub
@@ -457,7 +456,7 @@ EventExitSub:
     ''' </summary>
     Private Sub Txt16_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Txt16.KeyPress
         Dim KeyAscii As Short = VB.Asc(eventArgs.KeyChar)
-        If KeyAscii = 13 Then
+        If KeyAscii = Keys.Return Then
             Txt28.Focus()
             KeyAscii = 0
         End If
@@ -486,12 +485,12 @@ EventExitSub:
     ''' Rewrites the text into its editing form. Val reads the number once the grouping commas are
     ''' dropped, and the "########0" pattern prints it with no grouping or decimals, so "1,500"
     ''' becomes "1500", 12.6 becomes "13" and an empty box becomes "0". MaxLength 9 limits typing to
-    ''' nine characters. The colour comes from QBColor(9), where the later money boxes use Color.Blue.
+    ''' nine characters.
     ''' </summary>
     Private Sub Txt17_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Txt17.Enter
         Txt17.Text = VB.Format(VB.Val(VB.Replace(Txt17.Text, ",", "")), "########0")
         Txt17.MaxLength = 9
-        Txt17.ForeColor = System.Drawing.ColorTranslator.FromOle(VB.QBColor(9))
+        Txt17.ForeColor = System.Drawing.Color.Blue
         Txt17.SelectionStart = 0
         Txt17.SelectionLength = VB.Len(Txt17.Text)
     End Sub
@@ -499,11 +498,11 @@ EventExitSub:
     ''' Up from the first money box goes back to the date box Txt8, and Down goes to Txt18.
     ''' </summary>
     Private Sub Txt17_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles Txt17.KeyDown
-        If eventArgs.KeyCode = 38 Then
+        If eventArgs.KeyCode = Keys.Up Then
             Txt8.Focus()
             Exit Sub
         End If
-        If eventArgs.KeyCode = 40 Then
+        If eventArgs.KeyCode = Keys.Down Then
             Txt18.Focus()
         End If
     End Sub
@@ -512,7 +511,7 @@ EventExitSub:
     ''' </summary>
     Private Sub Txt17_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Txt17.KeyPress
         Dim KeyAscii As Short = VB.Asc(eventArgs.KeyChar)
-        If KeyAscii = 13 Then
+        If KeyAscii = Keys.Return Then
             Txt18.Focus()
             KeyAscii = 0
         End If
@@ -566,11 +565,11 @@ EventExitSub:
     ''' Txt18 links to Txt17 above and Txt19 below.
     ''' </summary>
     Private Sub Txt18_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles Txt18.KeyDown
-        If eventArgs.KeyCode = 38 Then
+        If eventArgs.KeyCode = Keys.Up Then
             Txt17.Focus()
             Exit Sub
         End If
-        If eventArgs.KeyCode = 40 Then
+        If eventArgs.KeyCode = Keys.Down Then
             Txt19.Focus()
         End If
     End Sub
@@ -579,7 +578,7 @@ EventExitSub:
     ''' </summary>
     Private Sub Txt18_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Txt18.KeyPress
         Dim KeyAscii As Short = VB.Asc(eventArgs.KeyChar)
-        If KeyAscii = 13 Then
+        If KeyAscii = Keys.Return Then
             Txt19.Focus()
             KeyAscii = 0
         End If
@@ -632,11 +631,11 @@ EventExitSub:
     ''' Up goes to Txt18 and Down goes to Txt20.
     ''' </summary>
     Private Sub Txt19_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles Txt19.KeyDown
-        If eventArgs.KeyCode = 38 Then
+        If eventArgs.KeyCode = Keys.Up Then
             Txt18.Focus()
             Exit Sub
         End If
-        If eventArgs.KeyCode = 40 Then
+        If eventArgs.KeyCode = Keys.Down Then
             Txt20.Focus()
         End If
     End Sub
@@ -645,7 +644,7 @@ EventExitSub:
     ''' </summary>
     Private Sub Txt19_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Txt19.KeyPress
         Dim KeyAscii As Short = VB.Asc(eventArgs.KeyChar)
-        If KeyAscii = 13 Then
+        If KeyAscii = Keys.Return Then
             Txt20.Focus()
             KeyAscii = 0
         End If
@@ -697,11 +696,11 @@ EventExitSub:
     ''' Txt20 links to Txt19 above and Txt21 below.
     ''' </summary>
     Private Sub Txt20_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles Txt20.KeyDown
-        If eventArgs.KeyCode = 38 Then
+        If eventArgs.KeyCode = Keys.Up Then
             Txt19.Focus()
             Exit Sub
         End If
-        If eventArgs.KeyCode = 40 Then
+        If eventArgs.KeyCode = Keys.Down Then
             Txt21.Focus()
         End If
     End Sub
@@ -710,7 +709,7 @@ EventExitSub:
     ''' </summary>
     Private Sub Txt20_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Txt20.KeyPress
         Dim KeyAscii As Short = VB.Asc(eventArgs.KeyChar)
-        If KeyAscii = 13 Then
+        If KeyAscii = Keys.Return Then
             Txt21.Focus()
             KeyAscii = 0
         End If
@@ -761,11 +760,11 @@ EventExitSub:
     ''' Up goes to Txt20 and Down goes to Txt22.
     ''' </summary>
     Private Sub Txt21_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles Txt21.KeyDown
-        If eventArgs.KeyCode = 38 Then
+        If eventArgs.KeyCode = Keys.Up Then
             Txt20.Focus()
             Exit Sub
         End If
-        If eventArgs.KeyCode = 40 Then
+        If eventArgs.KeyCode = Keys.Down Then
             Txt22.Focus()
         End If
     End Sub
@@ -774,7 +773,7 @@ EventExitSub:
     ''' </summary>
     Private Sub Txt21_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Txt21.KeyPress
         Dim KeyAscii As Short = VB.Asc(eventArgs.KeyChar)
-        If KeyAscii = 13 Then
+        If KeyAscii = Keys.Return Then
             Txt22.Focus()
             KeyAscii = 0
         End If
@@ -826,11 +825,11 @@ EventExitSub:
     ''' Txt22 links to Txt21 above and Txt23 below.
     ''' </summary>
     Private Sub Txt22_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles Txt22.KeyDown
-        If eventArgs.KeyCode = 38 Then
+        If eventArgs.KeyCode = Keys.Up Then
             Txt21.Focus()
             Exit Sub
         End If
-        If eventArgs.KeyCode = 40 Then
+        If eventArgs.KeyCode = Keys.Down Then
             Txt23.Focus()
         End If
     End Sub
@@ -839,7 +838,7 @@ EventExitSub:
     ''' </summary>
     Private Sub Txt22_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Txt22.KeyPress
         Dim KeyAscii As Short = VB.Asc(eventArgs.KeyChar)
-        If KeyAscii = 13 Then
+        If KeyAscii = Keys.Return Then
             Txt23.Focus()
             KeyAscii = 0
         End If
@@ -891,11 +890,11 @@ EventExitSub:
     ''' Up goes to Txt22 and Down goes to Txt24.
     ''' </summary>
     Private Sub Txt23_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles Txt23.KeyDown
-        If eventArgs.KeyCode = 38 Then
+        If eventArgs.KeyCode = Keys.Up Then
             Txt22.Focus()
             Exit Sub
         End If
-        If eventArgs.KeyCode = 40 Then
+        If eventArgs.KeyCode = Keys.Down Then
             Txt24.Focus()
         End If
     End Sub
@@ -904,7 +903,7 @@ EventExitSub:
     ''' </summary>
     Private Sub Txt23_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Txt23.KeyPress
         Dim KeyAscii As Short = VB.Asc(eventArgs.KeyChar)
-        If KeyAscii = 13 Then
+        If KeyAscii = Keys.Return Then
             Txt24.Focus()
             KeyAscii = 0
         End If
@@ -955,11 +954,11 @@ EventExitSub:
     ''' Up returns to Txt23 and Down moves to Txt25, the last box in the money chain.
     ''' </summary>
     Private Sub Txt24_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles Txt24.KeyDown
-        If eventArgs.KeyCode = 38 Then
+        If eventArgs.KeyCode = Keys.Up Then
             Txt23.Focus()
             Exit Sub
         End If
-        If eventArgs.KeyCode = 40 Then
+        If eventArgs.KeyCode = Keys.Down Then
             Txt25.Focus()
         End If
     End Sub
@@ -968,7 +967,7 @@ EventExitSub:
     ''' </summary>
     Private Sub Txt24_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Txt24.KeyPress
         Dim KeyAscii As Short = VB.Asc(eventArgs.KeyChar)
-        If KeyAscii = 13 Then
+        If KeyAscii = Keys.Return Then
             Txt25.Focus()
             KeyAscii = 0
         End If
