@@ -74,11 +74,11 @@ Public Class miroren_FHAtensel
 
     Private Sub Cmd_Help_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Cmd_Help.Click
 
-        Dim App_Dpath As String
+        Dim Help_Path As String
         ' Only the copy of the path inside the /PRJ argument has its spaces turned into %20. The
         ' executable path on the next line is passed as it is.
-        App_Dpath = Replace(miroren_Var.App_Path.Trim, " ", "%20")
-        Process.Start(miroren_Var.App_Path & "\HM2GO.EXE", " /P:8811 /T:0 /PRJ:" & App_Dpath & "\help\index.html?Help_FHASoftware.HTM")
+        Help_Path = Replace(miroren_Var.App_Path.Trim, " ", "%20")
+        Process.Start(miroren_Var.App_Path & "\HM2GO.EXE", " /P:8811 /T:0 /PRJ:" & Help_Path & "\help\index.html?Help_FHASoftware.HTM")
 
     End Sub
 

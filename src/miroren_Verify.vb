@@ -161,7 +161,7 @@ Module miroren_Verify
                     R_Bank = currentRow(6)
                     R_SS = currentRow(7)
                     R_FHA = currentRow(8)
-                Catch MalFormedLineException As Exception
+                Catch ex As Exception
                 End Try
             End While
         End Using
@@ -185,7 +185,7 @@ Module miroren_Verify
                 A_Da.SelectCommand = New OleDbCommand(Sql, A_Con)
                 ' The command builder derives the INSERT used by Update from the SELECT; without
                 ' it Update has no insert command for the added row.
-                Dim A_Cmd As New OleDbCommandBuilder(A_Da)
+                Dim A_Cb As New OleDbCommandBuilder(A_Da)
 
                 A_Con.Open()
                 Dim A_Ds As New DataSet()
@@ -362,7 +362,7 @@ Module miroren_Verify
                 Sql = "Select * From Proj"
 
                 D_Da.SelectCommand = New OleDbCommand(Sql, Proj_Con)
-                Dim P_Cmd As New OleDbCommandBuilder(D_Da)
+                Dim P_Cb As New OleDbCommandBuilder(D_Da)
 
                 Proj_Con.Open()
 
@@ -493,7 +493,7 @@ Module miroren_Verify
                 Sql = "Select * From Tnt_Info"
 
                 Tnt_Da.SelectCommand = New OleDbCommand(Sql, Tnt_Con)
-                Dim Tnt_Cmd1 As New OleDbCommandBuilder(Tnt_Da)
+                Dim Tnt_Cb As New OleDbCommandBuilder(Tnt_Da)
 
                 Tnt_Con.Open()
 
@@ -900,7 +900,7 @@ Module miroren_Verify
                 Sql = "Select * From Tnt_Info"
 
                 Tnt_Da.SelectCommand = New OleDbCommand(Sql, Tnt_Con1)
-                Dim Tnt_Cmd1 As New OleDbCommandBuilder(Tnt_Da)
+                Dim Tnt_Cb As New OleDbCommandBuilder(Tnt_Da)
 
                 Tnt_Con1.Open()
 

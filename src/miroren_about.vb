@@ -28,11 +28,11 @@ Friend Class miroren_about
     End Sub
 
     Private Sub Cmd_Help_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cmd_Help.Click
-        Dim URL_S As String
+        Dim Help_Path As String
         ' Spaces become %20 only in the URL-style /PRJ argument; the executable path keeps
         ' App_Path unchanged.
-        URL_S = Replace(App_Path.Trim, " ", "%20")
-        Process.Start(App_Path & "\HM2GO.EXE", " /P:8811 /T:0 /PRJ:" & URL_S & "\help\index.html?Help_About.HTM")
+        Help_Path = Replace(App_Path.Trim, " ", "%20")
+        Process.Start(App_Path & "\HM2GO.EXE", " /P:8811 /T:0 /PRJ:" & Help_Path & "\help\index.html?Help_About.HTM")
     End Sub
 
     Private Sub Lbl2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Lbl2.Click

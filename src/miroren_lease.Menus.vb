@@ -284,11 +284,11 @@ Partial Public Class miroren_lease
     End Sub
     Private Sub HelpTopicsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpTopicsToolStripMenuItem.Click
         'Replace spaces in path name with %20 for help to work properly
-        Dim App_Name As String
+        Dim Help_Path As String
         ' Only the project argument gets %20 in place of spaces. For example, "C:\My Apps" becomes
         ' "C:\My%20Apps". The executable path is built from the unchanged App_Path.
-        App_Name = Replace(App_Path.Trim, " ", "%20")
-        System.Diagnostics.Process.Start(App_Path & "\HM2GO.EXE", " /P:8811 /T:0 /PRJ:" & App_Name & "\help\index.html")
+        Help_Path = Replace(App_Path.Trim, " ", "%20")
+        System.Diagnostics.Process.Start(App_Path & "\HM2GO.EXE", " /P:8811 /T:0 /PRJ:" & Help_Path & "\help\index.html")
     End Sub
     Private Sub AboutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutToolStripMenuItem.Click
         ' ShowDialog opens the default instance modally, so this form waits until the about box

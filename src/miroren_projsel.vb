@@ -88,14 +88,13 @@ Partial Public Class miroren_projsel
 
     Private Sub Cmd_Help_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Cmd_Help.Click
         Dim appExe$
-        Dim appToRun$
+        Dim Help_Path$
 
-        appExe$ = App_Path.Trim
         ' Only the help-project argument gets spaces encoded as %20; the executable path keeps its
         ' spaces.
-        appToRun$ = Replace(appExe$, " ", "%20")
+        Help_Path$ = Replace(App_Path.Trim, " ", "%20")
         appExe$ = App_Path & "\HM2GO.EXE"
-        Process.Start(appExe$, " /P:8811 /T:0 /PRJ:" & appToRun$ & "\help\index.html?Help_Project_Selection.HTM")
+        Process.Start(appExe$, " /P:8811 /T:0 /PRJ:" & Help_Path$ & "\help\index.html?Help_Project_Selection.HTM")
     End Sub
 
     Private Sub Cmd_Proj_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Cmd_Proj.Click

@@ -110,8 +110,8 @@ Friend Class miroren_prt
 	Private Sub Cmd_Help_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Cmd_Help.Click
 		' Only the /PRJ argument is URL-like, so its spaces become %20; the executable path keeps
 		' its spaces because Process.Start takes it as a file name.
-		Dim App_Path2 As String = Replace(App_Path.Trim(), " ", "%20")
-		System.Diagnostics.Process.Start(App_Path & "\HM2GO.EXE", " /P:8811 /T:0 /PRJ:" & App_Path2 & "\help\index.html?Help_Print_Options.HTM")
+		Dim Help_Path As String = Replace(App_Path.Trim(), " ", "%20")
+		System.Diagnostics.Process.Start(App_Path & "\HM2GO.EXE", " /P:8811 /T:0 /PRJ:" & Help_Path & "\help\index.html?Help_Print_Options.HTM")
 	End Sub
 
 	''' <summary>
@@ -373,11 +373,11 @@ Friend Class miroren_prt
 				Dim result As DialogResult = PrintDialog1.ShowDialog()
 				If (result = DialogResult.OK) Then
 					Dim Copies As Integer = PrintDocument1.PrinterSettings.Copies
-					' T_Page gets the first page and F_Page the last, matching the start and end
+					' From_Page gets the first page and To_Page the last, matching the start and end
 					' page order of PrintToPrinter. Both stay 0 unless a range is chosen, and 0 to
 					' 0 prints every page.
-					Dim T_Page As Integer = PrintDocument1.PrinterSettings.FromPage
-					Dim F_Page As Integer = PrintDocument1.PrinterSettings.ToPage
+					Dim From_Page As Integer = PrintDocument1.PrinterSettings.FromPage
+					Dim To_Page As Integer = PrintDocument1.PrinterSettings.ToPage
 					Dim PrtName As String = PrintDocument1.PrinterSettings.PrinterName
 					' Each ticked form is loaded into the same CryRpt in turn, so one loaded
 					' report replaces the one before it; the order here is the order the forms
@@ -399,7 +399,7 @@ Friend Class miroren_prt
                         CryRpt.PrintOptions.PrinterName = PrtName
                         ' True asks for collated copies; the same copy count and page range apply
                         ' to every form printed in this loop.
-                        CryRpt.PrintToPrinter(Copies, True, T_Page, F_Page)
+                        CryRpt.PrintToPrinter(Copies, True, From_Page, To_Page)
                     End If
 					If Chk_Sec8.Checked = True Then
 						If System.IO.File.Exists(App_Path & "\MIROREN_LIHTCLSE.RPT") = True Then
@@ -420,7 +420,7 @@ Friend Class miroren_prt
                             CrTable.ApplyLogOnInfo(CrTableLogonInfo)
                         Next
                         CryRpt.PrintOptions.PrinterName = PrtName
-                        CryRpt.PrintToPrinter(Copies, True, T_Page, F_Page)
+                        CryRpt.PrintToPrinter(Copies, True, From_Page, To_Page)
                     End If
 					If Chk_Pet.Checked = True Then
                         Rpt_Name = App_Path & "\MIROREN_PET.RPT"
@@ -437,7 +437,7 @@ Friend Class miroren_prt
                             CrTable.ApplyLogOnInfo(CrTableLogonInfo)
                         Next
                         CryRpt.PrintOptions.PrinterName = PrtName
-                        CryRpt.PrintToPrinter(Copies, True, T_Page, F_Page)
+                        CryRpt.PrintToPrinter(Copies, True, From_Page, To_Page)
                     End If
 					If Chk_Rnt.Checked = True Then
                         Rpt_Name = App_Path & "\MIROREN_APPL.RPT"
@@ -454,7 +454,7 @@ Friend Class miroren_prt
                             CrTable.ApplyLogOnInfo(CrTableLogonInfo)
                         Next
                         CryRpt.PrintOptions.PrinterName = PrtName
-                        CryRpt.PrintToPrinter(Copies, True, T_Page, F_Page)
+                        CryRpt.PrintToPrinter(Copies, True, From_Page, To_Page)
                     End If
 					If Chk_Emp.Checked = True Then
                         Rpt_Name = App_Path & "\MIROREN_EMPLOY.RPT"
@@ -471,7 +471,7 @@ Friend Class miroren_prt
                             CrTable.ApplyLogOnInfo(CrTableLogonInfo)
                         Next
                         CryRpt.PrintOptions.PrinterName = PrtName
-                        CryRpt.PrintToPrinter(Copies, True, T_Page, F_Page)
+                        CryRpt.PrintToPrinter(Copies, True, From_Page, To_Page)
                     End If
 					If Chk_Bank.Checked = True Then
                         Rpt_Name = App_Path & "\MIROREN_BANK.RPT"
@@ -488,7 +488,7 @@ Friend Class miroren_prt
                             CrTable.ApplyLogOnInfo(CrTableLogonInfo)
                         Next
                         CryRpt.PrintOptions.PrinterName = PrtName
-                        CryRpt.PrintToPrinter(Copies, True, T_Page, F_Page)
+                        CryRpt.PrintToPrinter(Copies, True, From_Page, To_Page)
                     End If
 					If Chk_Ver.Checked = True Then
                         Rpt_Name = App_Path & "\MIROREN_SOCSEC.RPT"
@@ -505,7 +505,7 @@ Friend Class miroren_prt
                             CrTable.ApplyLogOnInfo(CrTableLogonInfo)
                         Next
                         CryRpt.PrintOptions.PrinterName = PrtName
-                        CryRpt.PrintToPrinter(Copies, True, T_Page, F_Page)
+                        CryRpt.PrintToPrinter(Copies, True, From_Page, To_Page)
                     End If
                     ' CryRpt is closed only after printer output; after monitor output it stays
                     ' loaded in the viewer until the next Load.
