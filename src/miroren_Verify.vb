@@ -13,42 +13,43 @@ Module miroren_Verify
     ''' </summary>
     Dim Sql As String
     ''' <summary>
-    ''' A1 to A33 are column buffers for the tenant conversions: index N of every array holds one
-    ''' field of the Nth tenant row read, with indexes 0 to 200000 available.
+    ''' The Buf_ arrays are column buffers for the tenant conversions, each named after the shared
+    ''' variable of its field: index N of every array holds one field of the Nth tenant row read,
+    ''' with indexes 0 to 200000 available.
     ''' </summary>
-    Dim A1(200000) As Double
-    Dim A2(200000) As Double
-    Dim A3(200000) As String
-    Dim A4(200000) As String
-    Dim A5(200000) As String
-    Dim A6(200000) As Integer
-    Dim A7(200000) As String
-    Dim A8(200000) As Integer
-    Dim A9(200000) As String
-    Dim A10(200000) As Integer
-    Dim A11(200000) As String
-    Dim A12(200000) As Integer
-    Dim A13(200000) As String
-    Dim A14(200000) As Integer
-    Dim A15(200000) As String
-    Dim A16(200000) As Integer
-    Dim A17(200000) As String
-    Dim A18(200000) As Integer
-    Dim A19(200000) As String
-    Dim A20(200000) As Integer
-    Dim A21(200000) As String
-    Dim A22(200000) As String
-    Dim A23(200000) As Double
-    Dim A24(200000) As Double
-    Dim A25(200000) As Double
-    Dim A26(200000) As Double
-    Dim A27(200000) As Double
-    Dim A28(200000) As Double
-    Dim A29(200000) As Double
-    Dim A30(200000) As Double
-    Dim A31(200000) As String
-    Dim A32(200000) As String
-    Dim A33(200000) As String
+    Dim Buf_Tnt_ID(200000) As Double
+    Dim Buf_Proj_ID(200000) As Double
+    Dim Buf_Unit_No(200000) As String
+    Dim Buf_Unit_Add(200000) As String
+    Dim Buf_Tnt1(200000) As String
+    Dim Buf_Tnt1A(200000) As Integer
+    Dim Buf_Tnt2(200000) As String
+    Dim Buf_Tnt2A(200000) As Integer
+    Dim Buf_Tnt3(200000) As String
+    Dim Buf_Tnt3A(200000) As Integer
+    Dim Buf_Tnt4(200000) As String
+    Dim Buf_Tnt4A(200000) As Integer
+    Dim Buf_Tnt5(200000) As String
+    Dim Buf_Tnt5A(200000) As Integer
+    Dim Buf_Tnt6(200000) As String
+    Dim Buf_Tnt6A(200000) As Integer
+    Dim Buf_Tnt7(200000) As String
+    Dim Buf_Tnt7A(200000) As Integer
+    Dim Buf_Tnt8(200000) As String
+    Dim Buf_Tnt8A(200000) As Integer
+    Dim Buf_Eff_Dt(200000) As String
+    Dim Buf_End_Dt(200000) As String
+    Dim Buf_GMC(200000) As Double
+    Dim Buf_Tnt_Rnt(200000) As Double
+    Dim Buf_Utl_Ref(200000) As Double
+    Dim Buf_Sec_Dep(200000) As Double
+    Dim Buf_Bas(200000) As Double
+    Dim Buf_Mkt(200000) As Double
+    Dim Buf_Con(200000) As Double
+    Dim Buf_Utl(200000) As Double
+    Dim Buf_Con_Per(200000) As String
+    Dim Buf_Con_Add(200000) As String
+    Dim Buf_Con_Fon(200000) As String
     ''' <summary>
     ''' Number of tenant rows buffered so far and the exclusive bound of the insert loops; it lives
     ''' at module level and is only ever incremented, never reset here.
@@ -442,40 +443,40 @@ Module miroren_Verify
 
                 ' A_Cnt is not reset before reading, so these rows go after any already buffered
                 ' in this session.
-                A1(A_Cnt) = Val(Tnt_Read("Tnt_ID"))
-                A2(A_Cnt) = Val(Tnt_Read("Proj_ID"))
-                A3(A_Cnt) = Tnt_Read("Unit_No").ToString
-                A4(A_Cnt) = Tnt_Read("Unit_Add").ToString
-                A5(A_Cnt) = Tnt_Read("Tnt1").ToString
-                A6(A_Cnt) = CInt(Val(Tnt_Read("Tnt1A")))
-                A7(A_Cnt) = Tnt_Read("Tnt2").ToString
-                A8(A_Cnt) = CInt(Val(Tnt_Read("Tnt2A")))
-                A9(A_Cnt) = Tnt_Read("Tnt3").ToString
-                A10(A_Cnt) = CInt(Val(Tnt_Read("Tnt3A")))
-                A11(A_Cnt) = Tnt_Read("Tnt4").ToString
-                A12(A_Cnt) = CInt(Val(Tnt_Read("Tnt4A")))
-                A13(A_Cnt) = Tnt_Read("Tnt5").ToString
-                A14(A_Cnt) = CInt(Val(Tnt_Read("Tnt5A")))
-                A15(A_Cnt) = Tnt_Read("Tnt6").ToString
-                A16(A_Cnt) = CInt(Val(Tnt_Read("Tnt6A")))
-                A17(A_Cnt) = Tnt_Read("Tnt7").ToString
-                A18(A_Cnt) = CInt(Val(Tnt_Read("Tnt7A")))
-                A19(A_Cnt) = Tnt_Read("Tnt8").ToString
-                A20(A_Cnt) = CInt(Val(Tnt_Read("Tnt8A")))
-                A21(A_Cnt) = Tnt_Read("Lease_Eff").ToString
-                A22(A_Cnt) = Tnt_Read("Lease_End").ToString
-                A23(A_Cnt) = Val(Tnt_Read("GMC"))
-                A24(A_Cnt) = Val(Tnt_Read("TMR"))
-                A25(A_Cnt) = Val(Tnt_Read("UR"))
-                A26(A_Cnt) = Val(Tnt_Read("SD"))
-                A27(A_Cnt) = Val(Tnt_Read("Bas"))
+                Buf_Tnt_ID(A_Cnt) = Val(Tnt_Read("Tnt_ID"))
+                Buf_Proj_ID(A_Cnt) = Val(Tnt_Read("Proj_ID"))
+                Buf_Unit_No(A_Cnt) = Tnt_Read("Unit_No").ToString
+                Buf_Unit_Add(A_Cnt) = Tnt_Read("Unit_Add").ToString
+                Buf_Tnt1(A_Cnt) = Tnt_Read("Tnt1").ToString
+                Buf_Tnt1A(A_Cnt) = CInt(Val(Tnt_Read("Tnt1A")))
+                Buf_Tnt2(A_Cnt) = Tnt_Read("Tnt2").ToString
+                Buf_Tnt2A(A_Cnt) = CInt(Val(Tnt_Read("Tnt2A")))
+                Buf_Tnt3(A_Cnt) = Tnt_Read("Tnt3").ToString
+                Buf_Tnt3A(A_Cnt) = CInt(Val(Tnt_Read("Tnt3A")))
+                Buf_Tnt4(A_Cnt) = Tnt_Read("Tnt4").ToString
+                Buf_Tnt4A(A_Cnt) = CInt(Val(Tnt_Read("Tnt4A")))
+                Buf_Tnt5(A_Cnt) = Tnt_Read("Tnt5").ToString
+                Buf_Tnt5A(A_Cnt) = CInt(Val(Tnt_Read("Tnt5A")))
+                Buf_Tnt6(A_Cnt) = Tnt_Read("Tnt6").ToString
+                Buf_Tnt6A(A_Cnt) = CInt(Val(Tnt_Read("Tnt6A")))
+                Buf_Tnt7(A_Cnt) = Tnt_Read("Tnt7").ToString
+                Buf_Tnt7A(A_Cnt) = CInt(Val(Tnt_Read("Tnt7A")))
+                Buf_Tnt8(A_Cnt) = Tnt_Read("Tnt8").ToString
+                Buf_Tnt8A(A_Cnt) = CInt(Val(Tnt_Read("Tnt8A")))
+                Buf_Eff_Dt(A_Cnt) = Tnt_Read("Lease_Eff").ToString
+                Buf_End_Dt(A_Cnt) = Tnt_Read("Lease_End").ToString
+                Buf_GMC(A_Cnt) = Val(Tnt_Read("GMC"))
+                Buf_Tnt_Rnt(A_Cnt) = Val(Tnt_Read("TMR"))
+                Buf_Utl_Ref(A_Cnt) = Val(Tnt_Read("UR"))
+                Buf_Sec_Dep(A_Cnt) = Val(Tnt_Read("SD"))
+                Buf_Bas(A_Cnt) = Val(Tnt_Read("Bas"))
                 ' The old Note column is carried into the Note_Rate column on write.
-                A28(A_Cnt) = Val(Tnt_Read("Note"))                              'Rate
-                A29(A_Cnt) = Val(Tnt_Read("Cnt"))
-                A30(A_Cnt) = Val(Tnt_Read("UA"))
-                A31(A_Cnt) = Tnt_Read("Con_Per").ToString
-                A32(A_Cnt) = Tnt_Read("Con_Add").ToString
-                A33(A_Cnt) = Tnt_Read("Con_Fon").ToString
+                Buf_Mkt(A_Cnt) = Val(Tnt_Read("Note"))                              'Rate
+                Buf_Con(A_Cnt) = Val(Tnt_Read("Cnt"))
+                Buf_Utl(A_Cnt) = Val(Tnt_Read("UA"))
+                Buf_Con_Per(A_Cnt) = Tnt_Read("Con_Per").ToString
+                Buf_Con_Add(A_Cnt) = Tnt_Read("Con_Add").ToString
+                Buf_Con_Fon(A_Cnt) = Tnt_Read("Con_Fon").ToString
                 A_Cnt = A_Cnt + 1
 
             End While
@@ -507,43 +508,43 @@ Module miroren_Verify
                 For I = 0 To A_Cnt - 1
                     Tnt_Dr = Tnt_Dt.NewRow()
 
-                    Tnt_Dr("Tnt_ID") = A1(I)
-                    Tnt_Dr("Proj_ID") = A2(I)
-                    Tnt_Dr("Unit_No") = A3(I)
-                    Tnt_Dr("Unit_Add") = A4(I)
-                    Tnt_Dr("Tnt1") = A5(I)
-                    Tnt_Dr("Tnt1A") = A6(I)
-                    Tnt_Dr("Tnt2") = A7(I)
-                    Tnt_Dr("Tnt2A") = A8(I)
-                    Tnt_Dr("Tnt3") = A9(I)
-                    Tnt_Dr("Tnt3A") = A10(I)
-                    Tnt_Dr("Tnt4") = A11(I)
-                    Tnt_Dr("Tnt4A") = A12(I)
-                    Tnt_Dr("Tnt5") = A13(I)
-                    Tnt_Dr("Tnt5A") = A14(I)
-                    Tnt_Dr("Tnt6") = A15(I)
-                    Tnt_Dr("Tnt6A") = A16(I)
-                    Tnt_Dr("Tnt7") = A17(I)
-                    Tnt_Dr("Tnt7A") = A18(I)
-                    Tnt_Dr("Tnt8") = A19(I)
-                    Tnt_Dr("Tnt8A") = A20(I)
+                    Tnt_Dr("Tnt_ID") = Buf_Tnt_ID(I)
+                    Tnt_Dr("Proj_ID") = Buf_Proj_ID(I)
+                    Tnt_Dr("Unit_No") = Buf_Unit_No(I)
+                    Tnt_Dr("Unit_Add") = Buf_Unit_Add(I)
+                    Tnt_Dr("Tnt1") = Buf_Tnt1(I)
+                    Tnt_Dr("Tnt1A") = Buf_Tnt1A(I)
+                    Tnt_Dr("Tnt2") = Buf_Tnt2(I)
+                    Tnt_Dr("Tnt2A") = Buf_Tnt2A(I)
+                    Tnt_Dr("Tnt3") = Buf_Tnt3(I)
+                    Tnt_Dr("Tnt3A") = Buf_Tnt3A(I)
+                    Tnt_Dr("Tnt4") = Buf_Tnt4(I)
+                    Tnt_Dr("Tnt4A") = Buf_Tnt4A(I)
+                    Tnt_Dr("Tnt5") = Buf_Tnt5(I)
+                    Tnt_Dr("Tnt5A") = Buf_Tnt5A(I)
+                    Tnt_Dr("Tnt6") = Buf_Tnt6(I)
+                    Tnt_Dr("Tnt6A") = Buf_Tnt6A(I)
+                    Tnt_Dr("Tnt7") = Buf_Tnt7(I)
+                    Tnt_Dr("Tnt7A") = Buf_Tnt7A(I)
+                    Tnt_Dr("Tnt8") = Buf_Tnt8(I)
+                    Tnt_Dr("Tnt8A") = Buf_Tnt8A(I)
                     Tnt_Dr("Tnt9") = ""
                     Tnt_Dr("Tnt9A") = 0
                     Tnt_Dr("Tnt10") = ""
                     Tnt_Dr("Tnt10A") = 0
-                    Tnt_Dr("Lease_Eff") = A21(I)
-                    Tnt_Dr("Lease_End") = A22(I)
-                    Tnt_Dr("GMC") = A23(I)
-                    Tnt_Dr("TMR") = A24(I)
-                    Tnt_Dr("UR") = A25(I)
-                    Tnt_Dr("SD") = A26(I)
-                    Tnt_Dr("Bas") = A27(I)
-                    Tnt_Dr("Note_Rate") = A28(I)
-                    Tnt_Dr("Cnt") = A29(I)
-                    Tnt_Dr("UA") = A30(I)
-                    Tnt_Dr("Con_Per") = A31(I)
-                    Tnt_Dr("Con_Add") = A32(I)
-                    Tnt_Dr("Con_Fon") = A33(I)
+                    Tnt_Dr("Lease_Eff") = Buf_Eff_Dt(I)
+                    Tnt_Dr("Lease_End") = Buf_End_Dt(I)
+                    Tnt_Dr("GMC") = Buf_GMC(I)
+                    Tnt_Dr("TMR") = Buf_Tnt_Rnt(I)
+                    Tnt_Dr("UR") = Buf_Utl_Ref(I)
+                    Tnt_Dr("SD") = Buf_Sec_Dep(I)
+                    Tnt_Dr("Bas") = Buf_Bas(I)
+                    Tnt_Dr("Note_Rate") = Buf_Mkt(I)
+                    Tnt_Dr("Cnt") = Buf_Con(I)
+                    Tnt_Dr("UA") = Buf_Utl(I)
+                    Tnt_Dr("Con_Per") = Buf_Con_Per(I)
+                    Tnt_Dr("Con_Add") = Buf_Con_Add(I)
+                    Tnt_Dr("Con_Fon") = Buf_Con_Fon(I)
 
                     Tnt_Ds.Tables("Tnt_Info").Rows.Add(Tnt_Dr)
                     ' Update inside the loop writes each tenant as soon as it is added, so a
@@ -842,39 +843,39 @@ Module miroren_Verify
             Dim Tnt_Read As OleDbDataReader = Tnt_Cmd.ExecuteReader(CommandBehavior.CloseConnection)
             While Tnt_Read.Read
 
-                A1(A_Cnt) = Val(Tnt_Read("Tnt_ID"))
-                A2(A_Cnt) = Val(Tnt_Read("Proj_ID"))
-                A3(A_Cnt) = Tnt_Read("Unit_No").ToString
-                A4(A_Cnt) = Tnt_Read("Unit_Add").ToString
-                A5(A_Cnt) = Tnt_Read("Tnt1").ToString
-                A6(A_Cnt) = CInt(Val(Tnt_Read("Tnt1A")))
-                A7(A_Cnt) = Tnt_Read("Tnt2").ToString
-                A8(A_Cnt) = CInt(Val(Tnt_Read("Tnt2A")))
-                A9(A_Cnt) = Tnt_Read("Tnt3").ToString
-                A10(A_Cnt) = CInt(Val(Tnt_Read("Tnt3A")))
-                A11(A_Cnt) = Tnt_Read("Tnt4").ToString
-                A12(A_Cnt) = CInt(Val(Tnt_Read("Tnt4A")))
-                A13(A_Cnt) = Tnt_Read("Tnt5").ToString
-                A14(A_Cnt) = CInt(Val(Tnt_Read("Tnt5A")))
-                A15(A_Cnt) = Tnt_Read("Tnt6").ToString
-                A16(A_Cnt) = CInt(Val(Tnt_Read("Tnt6A")))
-                A17(A_Cnt) = Tnt_Read("Tnt7").ToString
-                A18(A_Cnt) = CInt(Val(Tnt_Read("Tnt7A")))
-                A19(A_Cnt) = Tnt_Read("Tnt8").ToString
-                A20(A_Cnt) = CInt(Val(Tnt_Read("Tnt8A")))
-                A21(A_Cnt) = Tnt_Read("Lease_Eff").ToString
-                A22(A_Cnt) = Tnt_Read("Lease_End").ToString
-                A23(A_Cnt) = Val(Tnt_Read("GMC"))
-                A24(A_Cnt) = Val(Tnt_Read("TMR"))
-                A25(A_Cnt) = Val(Tnt_Read("UR"))
-                A26(A_Cnt) = Val(Tnt_Read("SD"))
-                A27(A_Cnt) = Val(Tnt_Read("Bas"))
-                A28(A_Cnt) = Val(Tnt_Read("Note_Rate"))
-                A29(A_Cnt) = Val(Tnt_Read("Cnt"))
-                A30(A_Cnt) = Val(Tnt_Read("UA"))
-                A31(A_Cnt) = Tnt_Read("Con_Per").ToString
-                A32(A_Cnt) = Tnt_Read("Con_Add").ToString
-                A33(A_Cnt) = Tnt_Read("Con_Fon").ToString
+                Buf_Tnt_ID(A_Cnt) = Val(Tnt_Read("Tnt_ID"))
+                Buf_Proj_ID(A_Cnt) = Val(Tnt_Read("Proj_ID"))
+                Buf_Unit_No(A_Cnt) = Tnt_Read("Unit_No").ToString
+                Buf_Unit_Add(A_Cnt) = Tnt_Read("Unit_Add").ToString
+                Buf_Tnt1(A_Cnt) = Tnt_Read("Tnt1").ToString
+                Buf_Tnt1A(A_Cnt) = CInt(Val(Tnt_Read("Tnt1A")))
+                Buf_Tnt2(A_Cnt) = Tnt_Read("Tnt2").ToString
+                Buf_Tnt2A(A_Cnt) = CInt(Val(Tnt_Read("Tnt2A")))
+                Buf_Tnt3(A_Cnt) = Tnt_Read("Tnt3").ToString
+                Buf_Tnt3A(A_Cnt) = CInt(Val(Tnt_Read("Tnt3A")))
+                Buf_Tnt4(A_Cnt) = Tnt_Read("Tnt4").ToString
+                Buf_Tnt4A(A_Cnt) = CInt(Val(Tnt_Read("Tnt4A")))
+                Buf_Tnt5(A_Cnt) = Tnt_Read("Tnt5").ToString
+                Buf_Tnt5A(A_Cnt) = CInt(Val(Tnt_Read("Tnt5A")))
+                Buf_Tnt6(A_Cnt) = Tnt_Read("Tnt6").ToString
+                Buf_Tnt6A(A_Cnt) = CInt(Val(Tnt_Read("Tnt6A")))
+                Buf_Tnt7(A_Cnt) = Tnt_Read("Tnt7").ToString
+                Buf_Tnt7A(A_Cnt) = CInt(Val(Tnt_Read("Tnt7A")))
+                Buf_Tnt8(A_Cnt) = Tnt_Read("Tnt8").ToString
+                Buf_Tnt8A(A_Cnt) = CInt(Val(Tnt_Read("Tnt8A")))
+                Buf_Eff_Dt(A_Cnt) = Tnt_Read("Lease_Eff").ToString
+                Buf_End_Dt(A_Cnt) = Tnt_Read("Lease_End").ToString
+                Buf_GMC(A_Cnt) = Val(Tnt_Read("GMC"))
+                Buf_Tnt_Rnt(A_Cnt) = Val(Tnt_Read("TMR"))
+                Buf_Utl_Ref(A_Cnt) = Val(Tnt_Read("UR"))
+                Buf_Sec_Dep(A_Cnt) = Val(Tnt_Read("SD"))
+                Buf_Bas(A_Cnt) = Val(Tnt_Read("Bas"))
+                Buf_Mkt(A_Cnt) = Val(Tnt_Read("Note_Rate"))
+                Buf_Con(A_Cnt) = Val(Tnt_Read("Cnt"))
+                Buf_Utl(A_Cnt) = Val(Tnt_Read("UA"))
+                Buf_Con_Per(A_Cnt) = Tnt_Read("Con_Per").ToString
+                Buf_Con_Add(A_Cnt) = Tnt_Read("Con_Add").ToString
+                Buf_Con_Fon(A_Cnt) = Tnt_Read("Con_Fon").ToString
                 A_Cnt = A_Cnt + 1
 
             End While
@@ -912,44 +913,44 @@ Module miroren_Verify
                 For I = 0 To A_Cnt - 1
                     Tnt_Dr = Tnt_Dt.NewRow()
 
-                    Tnt_Dr("Tnt_ID") = A1(I)
-                    Tnt_Dr("Proj_ID") = A2(I)
-                    Tnt_Dr("Unit_No") = A3(I)
-                    Tnt_Dr("Unit_Add") = A4(I)
-                    Tnt_Dr("Tnt1") = A5(I)
-                    Tnt_Dr("Tnt1A") = A6(I)
-                    Tnt_Dr("Tnt2") = A7(I)
-                    Tnt_Dr("Tnt2A") = A8(I)
-                    Tnt_Dr("Tnt3") = A9(I)
-                    Tnt_Dr("Tnt3A") = A10(I)
-                    Tnt_Dr("Tnt4") = A11(I)
-                    Tnt_Dr("Tnt4A") = A12(I)
-                    Tnt_Dr("Tnt5") = A13(I)
-                    Tnt_Dr("Tnt5A") = A14(I)
-                    Tnt_Dr("Tnt6") = A15(I)
-                    Tnt_Dr("Tnt6A") = A16(I)
-                    Tnt_Dr("Tnt7") = A17(I)
-                    Tnt_Dr("Tnt7A") = A18(I)
-                    Tnt_Dr("Tnt8") = A19(I)
-                    Tnt_Dr("Tnt8A") = A20(I)
+                    Tnt_Dr("Tnt_ID") = Buf_Tnt_ID(I)
+                    Tnt_Dr("Proj_ID") = Buf_Proj_ID(I)
+                    Tnt_Dr("Unit_No") = Buf_Unit_No(I)
+                    Tnt_Dr("Unit_Add") = Buf_Unit_Add(I)
+                    Tnt_Dr("Tnt1") = Buf_Tnt1(I)
+                    Tnt_Dr("Tnt1A") = Buf_Tnt1A(I)
+                    Tnt_Dr("Tnt2") = Buf_Tnt2(I)
+                    Tnt_Dr("Tnt2A") = Buf_Tnt2A(I)
+                    Tnt_Dr("Tnt3") = Buf_Tnt3(I)
+                    Tnt_Dr("Tnt3A") = Buf_Tnt3A(I)
+                    Tnt_Dr("Tnt4") = Buf_Tnt4(I)
+                    Tnt_Dr("Tnt4A") = Buf_Tnt4A(I)
+                    Tnt_Dr("Tnt5") = Buf_Tnt5(I)
+                    Tnt_Dr("Tnt5A") = Buf_Tnt5A(I)
+                    Tnt_Dr("Tnt6") = Buf_Tnt6(I)
+                    Tnt_Dr("Tnt6A") = Buf_Tnt6A(I)
+                    Tnt_Dr("Tnt7") = Buf_Tnt7(I)
+                    Tnt_Dr("Tnt7A") = Buf_Tnt7A(I)
+                    Tnt_Dr("Tnt8") = Buf_Tnt8(I)
+                    Tnt_Dr("Tnt8A") = Buf_Tnt8A(I)
                     ' Old rows carry only eight members, so the two new slots start empty.
                     Tnt_Dr("Tnt9") = ""
                     Tnt_Dr("Tnt9A") = 0
                     Tnt_Dr("Tnt10") = ""
                     Tnt_Dr("Tnt10A") = 0
-                    Tnt_Dr("Lease_Eff") = A21(I)
-                    Tnt_Dr("Lease_End") = A22(I)
-                    Tnt_Dr("GMC") = A23(I)
-                    Tnt_Dr("TMR") = A24(I)
-                    Tnt_Dr("UR") = A25(I)
-                    Tnt_Dr("SD") = A26(I)
-                    Tnt_Dr("Bas") = A27(I)
-                    Tnt_Dr("Note_Rate") = A28(I)
-                    Tnt_Dr("Cnt") = A29(I)
-                    Tnt_Dr("UA") = A30(I)
-                    Tnt_Dr("Con_Per") = A31(I)
-                    Tnt_Dr("Con_Add") = A32(I)
-                    Tnt_Dr("Con_Fon") = A33(I)
+                    Tnt_Dr("Lease_Eff") = Buf_Eff_Dt(I)
+                    Tnt_Dr("Lease_End") = Buf_End_Dt(I)
+                    Tnt_Dr("GMC") = Buf_GMC(I)
+                    Tnt_Dr("TMR") = Buf_Tnt_Rnt(I)
+                    Tnt_Dr("UR") = Buf_Utl_Ref(I)
+                    Tnt_Dr("SD") = Buf_Sec_Dep(I)
+                    Tnt_Dr("Bas") = Buf_Bas(I)
+                    Tnt_Dr("Note_Rate") = Buf_Mkt(I)
+                    Tnt_Dr("Cnt") = Buf_Con(I)
+                    Tnt_Dr("UA") = Buf_Utl(I)
+                    Tnt_Dr("Con_Per") = Buf_Con_Per(I)
+                    Tnt_Dr("Con_Add") = Buf_Con_Add(I)
+                    Tnt_Dr("Con_Fon") = Buf_Con_Fon(I)
 
                     Tnt_Ds.Tables("Tnt_Info").Rows.Add(Tnt_Dr)
                     Tnt_Da.Update(Tnt_Dt)
