@@ -160,7 +160,7 @@ Public Class miroren_FHAtensel
             ' Opens C<miroren_Var.FHA>.MDB in FHA_Path. miroren_Var.SQL holds the connection string
             ' first and is then reused for the query text.
             miroren_Var.SQL = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & FHA_Path & "\C" & miroren_Var.FHA & ".MDB;Jet OLEDB:Database Password=DB_PASSWORD_PLACEHOLDER;"
-            Dim CSQL2 As New OleDbConnection(miroren_Var.SQL)
+            Dim Cert_Con As New OleDbConnection(miroren_Var.SQL)
 
             ' The query has no WHERE clause. Every certification is read, and the year filter is
             ' applied row by row below.
@@ -168,11 +168,11 @@ Public Class miroren_FHAtensel
             ' Rows come back sorted by Unit_No first, so the list is grouped by unit.
             miroren_Var.SQL = miroren_Var.SQL & "Order by Unit_No ASC, Eff_Date ASC, C_Ent DESC "
 
-            Dim Command4 As OleDbCommand = New OleDbCommand(miroren_Var.SQL, CSQL2)
+            Dim Cert_Cmd As OleDbCommand = New OleDbCommand(miroren_Var.SQL, Cert_Con)
 
-            CSQL2.Open()
+            Cert_Con.Open()
             Dim RSMem As OleDbDataReader
-            RSMem = Command4.ExecuteReader(CommandBehavior.CloseConnection)
+            RSMem = Cert_Cmd.ExecuteReader(CommandBehavior.CloseConnection)
 
             Do While RSMem.Read
 
@@ -263,7 +263,7 @@ Public Class miroren_FHAtensel
                     List1.Items.Add(TUnit_No & TF_Name & Lease & TEff_Dt & TC_Ent & Cert_ID & TC_Act)
                 End If
             Loop
-            CSQL2.Close()
+            Cert_Con.Close()
         Catch ex As Exception
             ' Any database or date error is reported here. List1 keeps whatever rows were added
             ' before the failure.
@@ -396,7 +396,7 @@ Public Class miroren_FHAtensel
         Call Clr_Tnt()
         Try
             miroren_Var.SQL = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & FHA_Path & "\C" & miroren_Var.FHA & ".MDB;Jet OLEDB:Database Password=DB_PASSWORD_PLACEHOLDER;"
-            Dim CSQL2 As New OleDbConnection(miroren_Var.SQL)
+            Dim Cert_Con As New OleDbConnection(miroren_Var.SQL)
 
             miroren_Var.SQL = "Select * from Cert "
             miroren_Var.SQL = miroren_Var.SQL & "Where Unit_No = ? "
@@ -408,16 +408,16 @@ Public Class miroren_FHAtensel
             ' OLE DB fills ? placeholders by position and ignores the parameter names. The
             ' AddWithValue calls must stay in the same order as the placeholders: Unit_No,
             ' Eff_Date, Act_pro, C_Ent, Cert_ID.
-            Dim Command4 As OleDbCommand = New OleDbCommand(miroren_Var.SQL, CSQL2)
-            Command4.Parameters.AddWithValue("@Unit_No", miroren_Var.Unit_No)
-            Command4.Parameters.AddWithValue("@Eff_Date", miroren_Var.Eff_Dt)
-            Command4.Parameters.AddWithValue("@Act_pro", miroren_Var.C_Act)
-            Command4.Parameters.AddWithValue("@C_Ent", miroren_Var.C_Ent)
-            Command4.Parameters.AddWithValue("@Cert_ID", miroren_Var.Cert_ID)
+            Dim Cert_Cmd As OleDbCommand = New OleDbCommand(miroren_Var.SQL, Cert_Con)
+            Cert_Cmd.Parameters.AddWithValue("@Unit_No", miroren_Var.Unit_No)
+            Cert_Cmd.Parameters.AddWithValue("@Eff_Date", miroren_Var.Eff_Dt)
+            Cert_Cmd.Parameters.AddWithValue("@Act_pro", miroren_Var.C_Act)
+            Cert_Cmd.Parameters.AddWithValue("@C_Ent", miroren_Var.C_Ent)
+            Cert_Cmd.Parameters.AddWithValue("@Cert_ID", miroren_Var.Cert_ID)
 
-            CSQL2.Open()
+            Cert_Con.Open()
             Dim RSMem As OleDbDataReader
-            RSMem = Command4.ExecuteReader(CommandBehavior.CloseConnection)
+            RSMem = Cert_Cmd.ExecuteReader(CommandBehavior.CloseConnection)
             If RSMem.Read Then
 
                 ' N_Recert is stored as MMDDYYYY. It is reordered to YYYY,MM,DD, and DateAdd
@@ -476,7 +476,7 @@ Public Class miroren_FHAtensel
             End If
             ' The same connection object is closed here and reopened for the member query, using
             ' the same connection string.
-            CSQL2.Close()
+            Cert_Con.Close()
 
             miroren_Var.SQL = "Select * from mbr "
             miroren_Var.SQL = miroren_Var.SQL & "Where Unit_No = ? "
@@ -488,14 +488,14 @@ Public Class miroren_FHAtensel
             ' Slots with no matching row keep the empty string set by Clr_Tnt.
             miroren_Var.SQL = miroren_Var.SQL & "Order by Mbr_No ASC "
 
-            Command4 = New OleDbCommand(miroren_Var.SQL, CSQL2)
-            Command4.Parameters.AddWithValue("@Unit_No", miroren_Var.Unit_No)
-            Command4.Parameters.AddWithValue("@Eff_Date", miroren_Var.Eff_Dt)
-            Command4.Parameters.AddWithValue("@Act_pro", miroren_Var.C_Act)
-            Command4.Parameters.AddWithValue("@C_Ent", miroren_Var.C_Ent)
-            Command4.Parameters.AddWithValue("@Cert_ID", miroren_Var.Cert_ID)
-            CSQL2.Open()
-            RSMem = Command4.ExecuteReader(CommandBehavior.CloseConnection)
+            Cert_Cmd = New OleDbCommand(miroren_Var.SQL, Cert_Con)
+            Cert_Cmd.Parameters.AddWithValue("@Unit_No", miroren_Var.Unit_No)
+            Cert_Cmd.Parameters.AddWithValue("@Eff_Date", miroren_Var.Eff_Dt)
+            Cert_Cmd.Parameters.AddWithValue("@Act_pro", miroren_Var.C_Act)
+            Cert_Cmd.Parameters.AddWithValue("@C_Ent", miroren_Var.C_Ent)
+            Cert_Cmd.Parameters.AddWithValue("@Cert_ID", miroren_Var.Cert_ID)
+            Cert_Con.Open()
+            RSMem = Cert_Cmd.ExecuteReader(CommandBehavior.CloseConnection)
             ' Each name is first, optional middle and last name joined by single spaces and cut to
             ' 30 characters. A blank M_Name is left out rather than leaving a double space.
             Do While RSMem.Read
@@ -592,28 +592,28 @@ Public Class miroren_FHAtensel
                     End If
                 End If
             Loop
-            CSQL2.Close()
+            Cert_Con.Close()
 
             ' Unit addresses come from a second database, U<miroren_Var.FHA>.MDB, in the same
             ' folder.
             miroren_Var.SQL = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & FHA_Path & "\U" & miroren_Var.FHA & ".MDB;Jet OLEDB:Database Password=DB_PASSWORD_PLACEHOLDER;"
-            Dim CSQL3 As New OleDbConnection(miroren_Var.SQL)
+            Dim Unit_Con As New OleDbConnection(miroren_Var.SQL)
 
             miroren_Var.SQL = "Select * From [Unit_Data]"
             miroren_Var.SQL = miroren_Var.SQL & "Where Unit_No = ? "
-            Dim Command3 As OleDbCommand = New OleDbCommand(miroren_Var.SQL, CSQL3)
-            Command3.Parameters.AddWithValue("@Unit_No", miroren_Var.Unit_No)
+            Dim Unit_Cmd As OleDbCommand = New OleDbCommand(miroren_Var.SQL, Unit_Con)
+            Unit_Cmd.Parameters.AddWithValue("@Unit_No", miroren_Var.Unit_No)
 
-            CSQL3.Open()
+            Unit_Con.Open()
             Dim RSm As OleDbDataReader
-            RSm = Command3.ExecuteReader(CommandBehavior.CloseConnection)
+            RSm = Unit_Cmd.ExecuteReader(CommandBehavior.CloseConnection)
             ' Only the first row found for the unit is used. Unit_Add is built as
             ' street,city,state zip and cut to 50 characters.
             If RSm.Read Then
                 miroren_Var.Unit_Add = RSm.Item("U_Add").ToString.Trim & "," & RSm.Item("U_City").ToString.Trim & "," & RSm.Item("U_St").ToString.Trim & " " & RSm.Item("U_Zip").ToString.Trim
                 miroren_Var.Unit_Add = Mid(miroren_Var.Unit_Add, 1, 50)
             End If
-            CSQL3.Close()
+            Unit_Con.Close()
         Catch ex As Exception
             ' On any error, fields already filled keep their new values and the rest keep the
             ' values from Clr_Tnt. The caller still runs Fill_Tnt_Info and closes the form.

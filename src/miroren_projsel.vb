@@ -37,22 +37,22 @@ Partial Public Class miroren_projsel
 
             'Connect to Access Project Information Database
             ConStr = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & App_Path & "\PROJECTINFO.MDB;Jet OLEDB:Database Password=<DB_PASSWORD>;"
-            Dim dbConn1 As New OleDb.OleDbConnection(ConStr)
+            Dim Proj_Con As New OleDb.OleDbConnection(ConStr)
             ConStr = "Select * From [Proj]"
-            Dim dbLook As OleDb.OleDbCommand = New OleDb.OleDbCommand(ConStr, dbConn1)
-            dbConn1.Open()
-            ' CommandBehavior.CloseConnection makes closing the reader also close dbConn1.
-            Dim POINTREADER As OleDb.OleDbDataReader = dbLook.ExecuteReader(CommandBehavior.CloseConnection)
-            Do While POINTREADER.Read
-                Pnm$ = POINTREADER.Item("P_Nm").ToString
-                CSZ$ = POINTREADER.Item("P_CSZ").ToString
-                ID$ = POINTREADER.Item("ID")
+            Dim Proj_Cmd As OleDb.OleDbCommand = New OleDb.OleDbCommand(ConStr, Proj_Con)
+            Proj_Con.Open()
+            ' CommandBehavior.CloseConnection makes closing the reader also close Proj_Con.
+            Dim Proj_Read As OleDb.OleDbDataReader = Proj_Cmd.ExecuteReader(CommandBehavior.CloseConnection)
+            Do While Proj_Read.Read
+                Pnm$ = Proj_Read.Item("P_Nm").ToString
+                CSZ$ = Proj_Read.Item("P_CSZ").ToString
+                ID$ = Proj_Read.Item("ID")
                 Pnm$ = Mid(Pnm$ & BLK$, 1, 52)
                 CSZ$ = Mid(CSZ$ & BLK$, 1, 46)
                 ID$ = Mid(ID$ & BLK$, 1, 20)
                 List1.Items.Add(Pnm$ & CSZ$ & ID$)
             Loop
-            dbConn1.Close()
+            Proj_Con.Close()
         Catch ex As Exception
             ' Any failure, such as a missing file, a wrong password or a missing column, is only
             ' shown in a message box. The list keeps whatever rows were added before the error.

@@ -183,10 +183,10 @@ Friend Class miroren_prt
 	''' </summary>
 	Private Sub Save_Report_Data()
 		Dim AppMDB As String
-		Dim Rptstr1 As String
-		Dim Rptstr2 As String
-		Dim Rptstr3 As String
-		Dim Rptstr4 As String
+		Dim Rpt_Hour As String
+		Dim Rpt_Min As String
+		Dim Rpt_Sec As String
+		Dim Rpt_Stamp As String
 		Dim R_Time As Date = TimeOfDay
         Try
 			' Each click replaces the copy from the previous click, so at most one temporary
@@ -198,23 +198,23 @@ Friend Class miroren_prt
 			End If
             ' The Hour, Minute and Second integers become strings; the <= 9 tests convert them
             ' back to numbers, and single digits get a leading zero.
-            Rptstr1 = R_Time.Hour
-            Rptstr2 = R_Time.Minute
-            Rptstr3 = R_Time.Second
-            If Rptstr1 <= 9 Then
-                Rptstr1 = "0" & Rptstr1
+            Rpt_Hour = R_Time.Hour
+            Rpt_Min = R_Time.Minute
+            Rpt_Sec = R_Time.Second
+            If Rpt_Hour <= 9 Then
+                Rpt_Hour = "0" & Rpt_Hour
             End If
-            If Rptstr2 <= 9 Then
-                Rptstr2 = "0" & Rptstr2
+            If Rpt_Min <= 9 Then
+                Rpt_Min = "0" & Rpt_Min
             End If
-            If Rptstr3 <= 9 Then
-                Rptstr3 = "0" & Rptstr3
+            If Rpt_Sec <= 9 Then
+                Rpt_Sec = "0" & Rpt_Sec
             End If
 			' For example, 9:05:07 gives "09", "05" and "07", so the file becomes 090507.MDB in
 			' the application folder.
-			Rptstr4 = Rptstr1 & Rptstr2 & Rptstr3
+			Rpt_Stamp = Rpt_Hour & Rpt_Min & Rpt_Sec
 			AppMDB = App_Path & "\Lse_Data.M03"
-			RPT_MDB = App_Path & "\" & Rptstr4 & ".MDB"
+			RPT_MDB = App_Path & "\" & Rpt_Stamp & ".MDB"
             ' The template itself is never opened for writing; all inserts go to the copy.
             FileCopy(AppMDB, RPT_MDB)
             SQL = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & RPT_MDB & ";Jet OLEDB:Database Password=<db-password>;"
