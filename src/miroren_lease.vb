@@ -69,7 +69,8 @@ EventExitSub:
 
     End Sub
     ''' <summary>
-    ''' Up returns focus to Txt6 and Down moves it to Txt10. Any other key reaches the text box normally.
+    ''' Up returns focus to Txt6 and Down moves it to Txt10. Any other key reaches the text box
+    ''' normally.
     ''' </summary>
     Private Sub Txt9_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles Txt9.KeyDown
         If eventArgs.KeyCode = Keys.Up Then
